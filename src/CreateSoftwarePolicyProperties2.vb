@@ -194,7 +194,6 @@ Public Class CreateSoftwarePolicyProperties2
     ''' An unset Date is still DateTime.MinValue and is sent. nextEvaluationDateSupplied decides
     ''' whether it counts. The Kind decides whether an offset is written.
     ''' </summary>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property nextEvaluationDate() As Date
         Get
             Return Me.nextEvaluationDateField

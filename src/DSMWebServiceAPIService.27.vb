@@ -383,4 +383,19 @@ Partial Public Class DSMWebServiceAPIService
         Me.DeleteSoftwarePackagesAsync(sessionId, softwarePackageIds, Nothing)
     End Sub
     
+    '''<remarks/>
+    Public Overloads Sub DeleteSoftwarePackagesAsync(ByVal sessionId As String, ByVal softwarePackageIds() As String, ByVal userState As Object)
+        If (Me.DeleteSoftwarePackagesOperationCompleted Is Nothing) Then
+            Me.DeleteSoftwarePackagesOperationCompleted = AddressOf Me.OnDeleteSoftwarePackagesOperationCompleted
+        End If
+        Me.InvokeAsync("DeleteSoftwarePackages", New Object() {sessionId, softwarePackageIds}, Me.DeleteSoftwarePackagesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnDeleteSoftwarePackagesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.DeleteSoftwarePackagesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent DeleteSoftwarePackagesCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
 End Class

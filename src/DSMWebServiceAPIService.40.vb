@@ -120,8 +120,7 @@ Partial Public Class DSMWebServiceAPIService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    <System.Xml.Serialization.XmlArrayAttribute("GetSoftwarePolicySoftwareJobsReturn", IsNullable:=true), System.Xml.Serialization.XmlArrayItemAttribute("softwareJobPropertiesArray", IsNullable:=false)>  _
-    Public Function GetSoftwarePolicySoftwareJobs(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, ByVal listHandle As Long, ByVal noOfSoftwareJobs As Long) As SoftwareJobProperties()
+    Public Function GetSoftwarePolicySoftwareJobs(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, ByVal listHandle As Long, ByVal noOfSoftwareJobs As Long) As <System.Xml.Serialization.XmlArrayAttribute("GetSoftwarePolicySoftwareJobsReturn", IsNullable:=true), System.Xml.Serialization.XmlArrayItemAttribute("softwareJobPropertiesArray", IsNullable:=false)> SoftwareJobProperties()
         ' listHandle must be the OpenListHandle from OpenSoftwarePolicySoftwareJobList with
         ' the same sessionId. noOfSoftwareJobs sets the page size for this call.
         Dim results() As Object = Me.Invoke("GetSoftwarePolicySoftwareJobs", New Object() {sessionId, listHandle, noOfSoftwareJobs})
@@ -270,8 +269,7 @@ Partial Public Class DSMWebServiceAPIService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    <System.Xml.Serialization.XmlArrayAttribute("GetSoftwarePackageGroupSoftwarePackagesRecursiveReturn", IsNullable:=true), System.Xml.Serialization.XmlArrayItemAttribute("softwarePackagePropertiesArray", IsNullable:=false)>  _
-    Public Function GetSoftwarePackageGroupSoftwarePackagesRecursive(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, ByVal listHandle As Long, ByVal noOfSoftwarePackages As Long) As SoftwarePackageProperties()
+    Public Function GetSoftwarePackageGroupSoftwarePackagesRecursive(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, ByVal listHandle As Long, ByVal noOfSoftwarePackages As Long) As <System.Xml.Serialization.XmlArrayAttribute("GetSoftwarePackageGroupSoftwarePackagesRecursiveReturn", IsNullable:=true), System.Xml.Serialization.XmlArrayItemAttribute("softwarePackagePropertiesArray", IsNullable:=false)> SoftwarePackageProperties()
         ' listHandle must come from OpenSoftwarePackageGroupSoftwarePackageListRecursive, not
         ' from a job list. Each list has its own Get and Close.
         Dim results() As Object = Me.Invoke("GetSoftwarePackageGroupSoftwarePackagesRecursive", New Object() {sessionId, listHandle, noOfSoftwarePackages})

@@ -239,7 +239,7 @@ Partial Public Class DSMWebServiceAPIService
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)> _
-    Public Function GetManagerDateTime(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String) As <System.Xml.Serialization.XmlElementAttribute("managerDateTime", IsNullable:=true)> Date
+    Public Function GetManagerDateTime(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String) As <System.Xml.Serialization.XmlElementAttribute("managerDateTime")> Date
         ' The single result slot holds the value of the managerDateTime element, unboxed here
         ' as Date.
         Dim results() As Object = Me.Invoke("GetManagerDateTime", New Object() {sessionId})

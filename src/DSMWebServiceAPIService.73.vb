@@ -148,7 +148,7 @@ Partial Public Class DSMWebServiceAPIService
     ''' Nothing gives Date.MinValue rather than leaving the time out.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Sub ActivateOSInstallation(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal osimTargetMACAddress As String, ByVal bWakeOnLAN As Boolean, ByVal bReboot As Boolean, ByVal bWaitForBootServer As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal activateTime As Date)
+    Public Sub ActivateOSInstallation(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal osimTargetMACAddress As String, ByVal bWakeOnLAN As Boolean, ByVal bReboot As Boolean, ByVal bWaitForBootServer As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal activateTime As Date)
         ' Seven values, in the order of the parameters above; swapping two Booleans would
         ' still compile but send each flag under the wrong element.
         Me.Invoke("ActivateOSInstallation", New Object() {sessionId, osimTargetMACAddress, bWakeOnLAN, bReboot, bWaitForBootServer, bWaitForImages, activateTime})
@@ -201,7 +201,7 @@ Partial Public Class DSMWebServiceAPIService
     ''' computer label.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Sub ActivateOSInstallationByName(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal osimTargetComputerLabel As String, ByVal bWakeOnLAN As Boolean, ByVal bReboot As Boolean, ByVal bWaitForBootServer As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal activateTime As Date)
+    Public Sub ActivateOSInstallationByName(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal osimTargetComputerLabel As String, ByVal bWakeOnLAN As Boolean, ByVal bReboot As Boolean, ByVal bWaitForBootServer As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal activateTime As Date)
         ' Keep the order identical to the parameter list above; the Begin and Async variants
         ' rely on it too.
         Me.Invoke("ActivateOSInstallationByName", New Object() {sessionId, osimTargetComputerLabel, bWakeOnLAN, bReboot, bWaitForBootServer, bWaitForImages, activateTime})
@@ -318,7 +318,7 @@ Partial Public Class DSMWebServiceAPIService
     ''' variants copy the same order.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Sub ReActivateOSInstallation(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal osimTargetMACAddress As String, ByVal bWakeOnLAN As Boolean, ByVal wakeOnLANSupplied As Boolean, ByVal bReboot As Boolean, ByVal rebootSupplied As Boolean, ByVal bWaitForBootServer As Boolean, ByVal waitForBootServerSupplied As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal waitForImagesSupplied As Boolean, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal activateTime As Date)
+    Public Sub ReActivateOSInstallation(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal osimTargetMACAddress As String, ByVal bWakeOnLAN As Boolean, ByVal wakeOnLANSupplied As Boolean, ByVal bReboot As Boolean, ByVal rebootSupplied As Boolean, ByVal bWaitForBootServer As Boolean, ByVal waitForBootServerSupplied As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal waitForImagesSupplied As Boolean, ByVal activateTime As Date)
         ' Eleven values in strict alternation of option and ...Supplied flag, ending with
         ' activateTime.
         Me.Invoke("ReActivateOSInstallation", New Object() {sessionId, osimTargetMACAddress, bWakeOnLAN, wakeOnLANSupplied, bReboot, rebootSupplied, bWaitForBootServer, waitForBootServerSupplied, bWaitForImages, waitForImagesSupplied, activateTime})
@@ -363,7 +363,7 @@ Partial Public Class DSMWebServiceAPIService
     ''' label.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Sub ReActivateOSInstallationByName(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal osimTargetComputerLabel As String, ByVal bWakeOnLAN As Boolean, ByVal wakeOnLANSupplied As Boolean, ByVal bReboot As Boolean, ByVal rebootSupplied As Boolean, ByVal bWaitForBootServer As Boolean, ByVal waitForBootServerSupplied As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal waitForImagesSupplied As Boolean, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal activateTime As Date)
+    Public Sub ReActivateOSInstallationByName(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal osimTargetComputerLabel As String, ByVal bWakeOnLAN As Boolean, ByVal wakeOnLANSupplied As Boolean, ByVal bReboot As Boolean, ByVal rebootSupplied As Boolean, ByVal bWaitForBootServer As Boolean, ByVal waitForBootServerSupplied As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal waitForImagesSupplied As Boolean, ByVal activateTime As Date)
         ' Values are matched to elements by position, so keep the alternating order of option
         ' and ...Supplied flag.
         Me.Invoke("ReActivateOSInstallationByName", New Object() {sessionId, osimTargetComputerLabel, bWakeOnLAN, wakeOnLANSupplied, bReboot, rebootSupplied, bWaitForBootServer, waitForBootServerSupplied, bWaitForImages, waitForImagesSupplied, activateTime})

@@ -48,7 +48,7 @@ Partial Public Class DSMWebServiceAPIService
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Sub ReInstallOS(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
                 ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-                ByVal osimTargetMACAddress As String, ByVal bWakeOnLAN As Boolean, ByVal wakeOnLANSupplied As Boolean, ByVal bReboot As Boolean, ByVal rebootSupplied As Boolean, ByVal bWaitForBootServer As Boolean, ByVal waitForBootServerSupplied As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal waitForImagesSupplied As Boolean, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+                ByVal osimTargetMACAddress As String, ByVal bWakeOnLAN As Boolean, ByVal wakeOnLANSupplied As Boolean, ByVal bReboot As Boolean, ByVal rebootSupplied As Boolean, ByVal bWaitForBootServer As Boolean, ByVal waitForBootServerSupplied As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal waitForImagesSupplied As Boolean,  _
                 ByVal activateTime As Date)
         ' Blocks the calling thread until the response arrives, and a SOAP fault from the
         ' server surfaces here as an exception. Each Boolean option is followed by its own
@@ -102,7 +102,7 @@ Partial Public Class DSMWebServiceAPIService
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Sub ReInstallOSByName(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
                 ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-                ByVal osimTargetComputerLabel As String, ByVal bWakeOnLAN As Boolean, ByVal wakeOnLANSupplied As Boolean, ByVal bReboot As Boolean, ByVal rebootSupplied As Boolean, ByVal bWaitForBootServer As Boolean, ByVal waitForBootServerSupplied As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal waitForImagesSupplied As Boolean, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+                ByVal osimTargetComputerLabel As String, ByVal bWakeOnLAN As Boolean, ByVal wakeOnLANSupplied As Boolean, ByVal bReboot As Boolean, ByVal rebootSupplied As Boolean, ByVal bWaitForBootServer As Boolean, ByVal waitForBootServerSupplied As Boolean, ByVal bWaitForImages As WSOSIMDEPLOY, ByVal waitForImagesSupplied As Boolean,  _
                 ByVal activateTime As Date)
         ' Same request shape as ReInstallOS, except the target is named by its computer label
         ' rather than its MAC address. activateTime is a Date, a value type, so a value is

@@ -384,4 +384,46 @@ Partial Public Class DSMWebServiceAPIService
         End If
     End Sub
     
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function WSAuthenticate(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal manager As String, ByVal compRequiresAuthentication As CompRequiresAuthentication, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal authenticationData As AuthenticationData, ByRef bAuthorized As Boolean) As <System.Xml.Serialization.XmlElementAttribute("WSAuthenticateReturn", IsNullable:=true)> String
+        ' bAuthorized is never sent; it is only filled from the response, at index 1 after
+        ' the return value.
+        Dim results() As Object = Me.Invoke("WSAuthenticate", New Object() {sessionId, manager, compRequiresAuthentication, authenticationData})
+        bAuthorized = CType(results(1),Boolean)
+        Return CType(results(0),String)
+    End Function
+    
+    '''<remarks/>
+    Public Function BeginWSAuthenticate(ByVal sessionId As String, ByVal manager As String, ByVal compRequiresAuthentication As CompRequiresAuthentication, ByVal authenticationData As AuthenticationData, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("WSAuthenticate", New Object() {sessionId, manager, compRequiresAuthentication, authenticationData}, callback, asyncState)
+    End Function
+    
+    '''<remarks/>
+    Public Function EndWSAuthenticate(ByVal asyncResult As System.IAsyncResult, ByRef bAuthorized As Boolean) As String
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        bAuthorized = CType(results(1),Boolean)
+        Return CType(results(0),String)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub WSAuthenticateAsync(ByVal sessionId As String, ByVal manager As String, ByVal compRequiresAuthentication As CompRequiresAuthentication, ByVal authenticationData As AuthenticationData)
+        Me.WSAuthenticateAsync(sessionId, manager, compRequiresAuthentication, authenticationData, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub WSAuthenticateAsync(ByVal sessionId As String, ByVal manager As String, ByVal compRequiresAuthentication As CompRequiresAuthentication, ByVal authenticationData As AuthenticationData, ByVal userState As Object)
+        If (Me.WSAuthenticateOperationCompleted Is Nothing) Then
+            Me.WSAuthenticateOperationCompleted = AddressOf Me.OnWSAuthenticateOperationCompleted
+        End If
+        Me.InvokeAsync("WSAuthenticate", New Object() {sessionId, manager, compRequiresAuthentication, authenticationData}, Me.WSAuthenticateOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnWSAuthenticateOperationCompleted(ByVal arg As Object)
+        If (Not (Me.WSAuthenticateCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent WSAuthenticateCompleted(Me, New WSAuthenticateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
 End Class

@@ -406,7 +406,6 @@ Public Class DistributionContainerProperties
     End Property
     
     '''<remarks/>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property regDateTime() As Date
         Get
             Return Me.regDateTimeField
@@ -417,7 +416,6 @@ Public Class DistributionContainerProperties
     End Property
     
     '''<remarks/>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property distDateTime() As Date
         Get
             Return Me.distDateTimeField
@@ -428,7 +426,6 @@ Public Class DistributionContainerProperties
     End Property
     
     '''<remarks/>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property haltDateTime() As Date
         Get
             Return Me.haltDateTimeField
@@ -507,7 +504,6 @@ Public Class DeliveryDistributionContainerProperties
     End Property
     
     '''<remarks/>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property distributionDateTime() As Date
         Get
             Return Me.distributionDateTimeField
@@ -528,7 +524,6 @@ Public Class DeliveryDistributionContainerProperties
     End Property
     
     '''<remarks/>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property haltDateTime() As Date
         Get
             Return Me.haltDateTimeField

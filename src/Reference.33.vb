@@ -654,3 +654,815 @@ Public Delegate Sub ResetTimeoutCompletedEventHandler(ByVal sender As Object, By
 ''' </summary>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
 Public Delegate Sub ResumeDeliveryDistributionContainersCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub ResumeDeliverySoftwareJobContainerCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub ResumeDeploymentJobCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub ResumeSoftwareJobsCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub RetryDeploymentJobCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub ScanPackageOnTargetComputersCompletedEventHandler(ByVal sender As Object, ByVal e As ScanPackageOnTargetComputersCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SealAndActivateSoftwareJobContainerCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SealAndBuildSoftwareJobContainerCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SealSoftwareJobContainersCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SealSoftwarePackagesCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SealSoftwarePoliciesCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SearchComputerPropertyCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SendDistributionContainerCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetAssetScriptJobCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetCatalogSoftwarePackageGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetComputerByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetComputerCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetDistributionContainerCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetDomainGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetOSIMComputerMACAddressByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetOSInstallationParameter2CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetOSInstallationParameterByName2CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetOSInstallationParameterByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetOSInstallationParameterCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetOSInstallationParametersByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetOSInstallationParametersCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetQuery2CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetQueryCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityAreaByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityAreaCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityAreaConfigurationByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityAreaConfigurationCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityClassPermissionsCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityGroupsPermissionsCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityObjectOwnerShipCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityObjectsPermissionsCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityObjectsSecurityAreaLinkagesCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityProfileByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSecurityProfileCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareGroupByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareJob2CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareJob3CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareJobCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareJobContainer2CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareJobContainer3CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareJobContainerCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwareJobContainerPriorityCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackage3CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageProcedure2CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageProcedure3CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageProcedure4CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageProcedure5CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageProcedureCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageProcedureGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePackageVolumeCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePolicy2CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePolicy3CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePolicyByName3CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePolicyByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetSoftwarePolicyCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetTimeoutValueCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetUnitGroup2CompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetUnitGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetUserProfileByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub SetUserProfileCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkComputersFromUnitGroupByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkComputersFromUnitGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkDomainGroupsFromDomainGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkDomainsFromDomainGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSecurityAreasFromSecurityProfileByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSecurityAreasFromSecurityProfileCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSecurityProfilesFromSecurityAreaByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSecurityProfilesFromSecurityAreaCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwareGroupsFromSoftwarePackageGroupByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwareGroupsFromSoftwarePackageGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwarePackageGroupsFromSoftwarePackageGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwarePackageProcedureGroupsFromSoftwarePackageGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwarePackageProceduresFromSoftwarePackageProcedureGroupByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwarePackageProceduresFromSoftwarePackageProcedureGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwarePackagesFromSoftwarePackageGroupByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwarePackagesFromSoftwarePackageGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwarePoliciesFromUnitGroupByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkSoftwarePoliciesFromUnitGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkUnitGroupsFromUnitGroupByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkUnitGroupsFromUnitGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkUserAccountsFromUnitGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnlinkUserProfilesFromUnitGroupCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnsealSoftwareJobContainersCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnsealSoftwarePackagesCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnsealSoftwarePoliciesByNameCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UnsealSoftwarePoliciesCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub UpdateAlertsCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub WSAuthenticateCompletedEventHandler(ByVal sender As Object, ByVal e As WSAuthenticateCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub WSChallenge2CompletedEventHandler(ByVal sender As Object, ByVal e As WSChallenge2CompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub WSChallengeCompletedEventHandler(ByVal sender As Object, ByVal e As WSChallengeCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub WriteVolumeFileCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum SDAgentStatus
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-SD-AGENTLESS")>  _
+    WSSDAGENTLESS
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-SD-ALERT")>  _
+    WSSDALERT
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-SD-INFORMATION")>  _
+    WSSDINFORMATION
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-SD-LEGACY")>  _
+    WSSDLEGACY
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-SD-NOTINSTALLED")>  _
+    WSSDNOTINSTALLED
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-SD-OPERATIONAL")>  _
+    WSSDOPERATIONAL
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-SD-PREREGISTERED")>  _
+    WSSDPREREGISTERED
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-SD-WARNING")>  _
+    WSSDWARNING
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum SecurityAreaLinkage
+    
+    '''<remarks/>
+    NOLINKAGE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum SecurityClassType
+    
+    '''<remarks/>
+    NONE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum SecurityGroup
+    
+    '''<remarks/>
+    NONE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum SecurityProfilePermission
+    
+    '''<remarks/>
+    NONE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum SecurityProfileType
+    
+    '''<remarks/>
+    NONE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum UnitProperty
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("UNIT-TYPE")>  _
+    UNITTYPE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum UnitSoftwareJobState
+    
+    '''<remarks/>
+    WAITING
+    
+    '''<remarks/>
+    INPROGRESS
+    
+    '''<remarks/>
+    OK
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("DSM-ERROR")>  _
+    DSMERROR
+    
+    '''<remarks/>
+    BUILDING
+    
+    '''<remarks/>
+    REMOVING
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("NOT-AVAILABLE")>  _
+    NOTAVAILABLE
+    
+    '''<remarks/>
+    CREATED
+    
+    '''<remarks/>
+    OBSOLETE
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("HALT-INPROGRESS")>  _
+    HALTINPROGRESS
+    
+    '''<remarks/>
+    HALTED
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum UnitType
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-UNIT-DISCOVERED-COMPUTER")>  _
+    WSUNITDISCOVEREDCOMPUTER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-UNIT-DISCOVERED-USER")>  _
+    WSUNITDISCOVEREDUSER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-UNIT-ENGINE")>  _
+    WSUNITENGINE
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("WS-UNIT-COMPUTER-USER")>  _
+    WSUNITCOMPUTERUSER
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum UserAccountProperty
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-UUID")>  _
+    USERACCOUNTUUID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-NAME")>  _
+    USERACCOUNTNAME
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-USAGE-LIST")>  _
+    USERACCOUNTUSAGELIST
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-URI")>  _
+    USERACCOUNTURI
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-LABEL")>  _
+    USERACCOUNTLABEL
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-DOMAIN-UUID")>  _
+    USERACCOUNTDOMAINUUID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-DOMAIN-LABEL")>  _
+    USERACCOUNTDOMAINLABEL
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-CREATION-USER")>  _
+    USERACCOUNTCREATIONUSER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-CREATION-DATE")>  _
+    USERACCOUNTCREATIONDATE
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-LAST-UPDATED-USER")>  _
+    USERACCOUNTLASTUPDATEDUSER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-LAST-UPDATED-DATE")>  _
+    USERACCOUNTLASTUPDATEDDATE
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-VERSION-NUMBER")>  _
+    USERACCOUNTVERSIONNUMBER
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum UserProfileProperty
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-UUID")>  _
+    USERPROFILEUUID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-ACCOUNT-UUID")>  _
+    USERACCOUNTUUID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-UUID")>  _
+    COMPUTERUUID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-LABEL")>  _
+    USERPROFILELABEL
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-REFERENCE-COUNT")>  _
+    USERPROFILEREFERENCECOUNT
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-USAGE-LIST")>  _
+    USERPROFILEUSAGELIST
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-DOMAIN-UUID")>  _
+    COMPUTERDOMAINUUID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-CREATION-USER")>  _
+    USERPROFILECREATIONUSER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-CREATION-DATE")>  _
+    USERPROFILECREATIONDATE
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-LAST-UPDATED-USER")>  _
+    USERPROFILELASTUPDATEDUSER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-LAST-UPDATED-DATE")>  _
+    USERPROFILELASTUPDATEDDATE
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("USER-PROFILE-VERSION-NUMBER")>  _
+    USERPROFILEVERSIONNUMBER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-PRIMARY-NETWORK-ADDRESS")>  _
+    COMPUTERPRIMARYNETWORKADDRESS
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-HOST-UUID")>  _
+    COMPUTERHOSTUUID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-ASSET-SOURCE-UUID")>  _
+    COMPUTERASSETSOURCEUUID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-HOST-NAME")>  _
+    COMPUTERHOSTNAME
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-SERIAL-NUMBER")>  _
+    COMPUTERSERIALNUMBER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-DISC-SERIAL-NUMBER")>  _
+    COMPUTERDISCSERIALNUMBER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-PRIMARY-MAC-ADDRESS")>  _
+    COMPUTERPRIMARYMACADDRESS
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-ASSET-TAG")>  _
+    COMPUTERASSETTAG
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-CLASSID")>  _
+    COMPUTERCLASSID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-USAGE-LIST")>  _
+    COMPUTERUSAGELIST
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-URI")>  _
+    COMPUTERURI
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-SYSTEM-ID")>  _
+    COMPUTERSYSTEMID
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-VENDOR-NAME")>  _
+    COMPUTERVENDORNAME
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-DOMAIN-LABEL")>  _
+    COMPUTERDOMAINLABEL
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-CREATION-USER")>  _
+    COMPUTERCREATIONUSER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-CREATION-DATE")>  _
+    COMPUTERCREATIONDATE
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-LAST-UPDATED-USER")>  _
+    COMPUTERLASTUPDATEDUSER
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-LAST-UPDATED-DATE")>  _
+    COMPUTERLASTUPDATEDDATE
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlEnumAttribute("COMPUTER-VERSION-NUMBER")>  _
+    COMPUTERVERSIONNUMBER
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum WSOSIMCONFIGSTATE
+    
+    '''<remarks/>
+    NONE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum WSOSIMCONFTYPE
+    
+    '''<remarks/>
+    NONE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum WSOSIMDEPLOY
+    
+    '''<remarks/>
+    NONE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum WSOSIMIRSTATUS
+    
+    '''<remarks/>
+    NONE
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn://www.ca.com/Unicenter/DSM/r11")>  _
+Public Enum WeekDay
+    
+    '''<remarks/>
+    SUNDAY
+    
+    '''<remarks/>
+    MONDAY
+    
+    '''<remarks/>
+    TUESDAY
+    
+    '''<remarks/>
+    WEDNESDAY
+    
+    '''<remarks/>
+    THURSDAY
+    
+    '''<remarks/>
+    FRIDAY
+    
+    '''<remarks/>
+    SATURDAY
+End Enum

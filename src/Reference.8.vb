@@ -955,7 +955,6 @@ Public Class SetSoftwarePolicyPropertiesByName3
     End Property
     
     '''<remarks/>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property nextEvaluationDate() As Date
         Get
             ' Date is a value type and cannot be Nothing, so this property always holds some
@@ -1443,7 +1442,6 @@ Public Class SetSoftwarePolicyProperties3
     End Property
     
     '''<remarks/>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property nextEvaluationDate() As Date
         Get
             ' The date can never be Nothing. Leave nextEvaluationDateSupplied False when the

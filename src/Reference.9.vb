@@ -224,7 +224,6 @@ Partial Public Class CreateSoftwarePolicyProperties3
     End Property
     
     '''<remarks/>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property nextEvaluationDate() As Date
         Get
             Return Me.nextEvaluationDateField

@@ -234,7 +234,6 @@ Public Class SetSoftwarePolicyProperties2
     ''' A Date cannot be Nothing, so unset it is DateTime.MinValue and still sent. Rely on
     ''' nextEvaluationDateSupplied. The value's Kind decides whether an offset is written.
     ''' </summary>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property nextEvaluationDate() As Date
         Get
             Return Me.nextEvaluationDateField

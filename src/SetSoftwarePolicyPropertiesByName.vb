@@ -235,7 +235,6 @@ Public Class SetSoftwarePolicyPropertiesByName
     ''' Test nextEvaluationDateSupplied rather than the value. The value's Kind decides whether
     ''' a UTC offset is written.
     ''' </summary>
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
     Public Property nextEvaluationDate() As Date
         Get
             Return Me.nextEvaluationDateField
