@@ -6,7 +6,7 @@ Module Module1
         Const strManager As String = "dsm-manager.example"
         ' Every call in this run goes to this one endpoint; the manager name is passed separately
         ' in each login round.
-        Dim DSMclient As New DSMWebServiceAPIService("http://203.0.113.10/UDSM_R11_WebService/mod_gsoap.dll")
+        Dim DSMclient As New DSMWebServiceAPIService(My.Settings.ManagerUrl)
 
         'Unified Login Example
         'Before you call on DSM Web Service Service, you must login to DSM Web Service Service.
@@ -356,7 +356,7 @@ Module Module1
     ''' Declare without Unicode marshals strings as ANSI, matching the A entry point. ptsExpiry is a
     ''' 64-bit Long to match the native timestamp.
     ''' </summary>
-    Friend Declare Function AcquireCredentialsHandle Lib "secur32.dll" Alias "AcquireCredentialsHandleA" (ByVal pszPrincipal As String, ByVal pszPackage As String, ByVal fCredentialUse As SECPKG_CRED, ByVal pvLogonID As IntPtr, ByVal pAuthData As IntPtr, ByVal pGetKeyFn As IntPtr, ByVal pvGetKeyArgument As IntPtr, ByRef phCredential As CredHandle, ByRef ptsExpiry As Long) As Integer
+    Friend Declare Function AcquireCredentialsHandle Lib "secur32.dll" Alias "AcquireCredentialsHandleA" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pszPrincipal As String, ByVal pszPackage As String, ByVal fCredentialUse As SECPKG_CRED, ByVal pvLogonID As IntPtr, ByVal pAuthData As IntPtr, ByVal pGetKeyFn As IntPtr, ByVal pvGetKeyArgument As IntPtr, ByRef phCredential As CredHandle, ByRef ptsExpiry As Long) As Integer
 
     ''' <summary>
     ''' Field order and Sequential layout must match the native structure, because it is read and
@@ -395,8 +395,8 @@ Module Module1
     ''' Both declarations share one entry point. This one takes phContext as IntPtr so IntPtr.Zero
     ''' can mean no context yet; the next passes an existing CtxtHandle ByRef.
     ''' </summary>
-    Friend Declare Function InitializeSecurityContext1 Lib "secur32.dll" Alias "InitializeSecurityContextA" (ByRef phCredential As CredHandle, ByVal phContext As IntPtr, ByVal pszTargetName As String, ByVal fContextReq As ISC_REQ, ByVal Reserved1 As Integer, ByVal TargetDataRep As SECURITY_DREP, ByRef pInput As SecBufferDesc, ByVal Reserved2 As Integer, ByRef phNewContext As CtxtHandle, ByRef pOutput As SecBufferDesc, ByRef pfContextAttr As Integer, ByRef ptsExpiry As Long) As Integer
-    Friend Declare Function InitializeSecurityContext2 Lib "secur32.dll" Alias "InitializeSecurityContextA" (ByRef phCredential As CredHandle, ByRef phContext As CtxtHandle, ByVal pszTargetName As String, ByVal fContextReq As ISC_REQ, ByVal Reserved1 As Integer, ByVal TargetDataRep As SECURITY_DREP, ByRef pInput As SecBufferDesc, ByVal Reserved2 As Integer, ByRef phNewContext As CtxtHandle, ByRef pOutput As SecBufferDesc, ByRef pfContextAttr As Integer, ByRef ptsExpiry As Long) As Integer
+    Friend Declare Function InitializeSecurityContext1 Lib "secur32.dll" Alias "InitializeSecurityContextA" (ByRef phCredential As CredHandle, ByVal phContext As IntPtr, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pszTargetName As String, ByVal fContextReq As ISC_REQ, ByVal Reserved1 As Integer, ByVal TargetDataRep As SECURITY_DREP, ByRef pInput As SecBufferDesc, ByVal Reserved2 As Integer, ByRef phNewContext As CtxtHandle, ByRef pOutput As SecBufferDesc, ByRef pfContextAttr As Integer, ByRef ptsExpiry As Long) As Integer
+    Friend Declare Function InitializeSecurityContext2 Lib "secur32.dll" Alias "InitializeSecurityContextA" (ByRef phCredential As CredHandle, ByRef phContext As CtxtHandle, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal pszTargetName As String, ByVal fContextReq As ISC_REQ, ByVal Reserved1 As Integer, ByVal TargetDataRep As SECURITY_DREP, ByRef pInput As SecBufferDesc, ByVal Reserved2 As Integer, ByRef phNewContext As CtxtHandle, ByRef pOutput As SecBufferDesc, ByRef pfContextAttr As Integer, ByRef ptsExpiry As Long) As Integer
 
     Friend Declare Function FreeContextBuffer Lib "secur32.dll" Alias "FreeContextBuffer" (ByVal pvContextBuffer As IntPtr) As Integer
     Friend Declare Function DeleteSecurityContext Lib "secur32.dll" Alias "DeleteSecurityContext" (ByRef phContext As CtxtHandle) As Integer

@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://203.0.113.10/UDSM_R11_WebService/mod_gsoap.dll")>  _
+        Public ReadOnly Property ManagerUrl() As String
+            Get
+                Return CType(Me("ManagerUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
