@@ -71,6 +71,14 @@ Public Class Manager
         End SyncLock
     End Function
 
+    Public ReadOnly Property OpenSessionCount As Integer
+        Get
+            SyncLock Sessions
+                Return Sessions.Count
+            End SyncLock
+        End Get
+    End Property
+
     Public Function IsSessionOpen(ByVal sessionId As String) As Boolean
         SyncLock Sessions
             Return Sessions.ContainsKey(If(sessionId, ""))
