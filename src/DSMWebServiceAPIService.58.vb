@@ -410,4 +410,22 @@ Partial Public Class DSMWebServiceAPIService
         Me.EndInvoke(asyncResult)
     End Sub
     
+    Public Overloads Sub DeleteSecurityAreasAsync(ByVal sessionId As String, ByVal areaIds() As String)
+        Me.DeleteSecurityAreasAsync(sessionId, areaIds, Nothing)
+    End Sub
+    
+    Public Overloads Sub DeleteSecurityAreasAsync(ByVal sessionId As String, ByVal areaIds() As String, ByVal userState As Object)
+        If (Me.DeleteSecurityAreasOperationCompleted Is Nothing) Then
+            Me.DeleteSecurityAreasOperationCompleted = AddressOf Me.OnDeleteSecurityAreasOperationCompleted
+        End If
+        Me.InvokeAsync("DeleteSecurityAreas", New Object() {sessionId, areaIds}, Me.DeleteSecurityAreasOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnDeleteSecurityAreasOperationCompleted(ByVal arg As Object)
+        If (Not (Me.DeleteSecurityAreasCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent DeleteSecurityAreasCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
 End Class

@@ -11,6 +11,12 @@ Partial Public Class DSMWebServiceAPIService
     Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
     
     '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub SetSecurityAreaConfiguration(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal securityAreaConfiguration As SecurityAreaConfiguration)
+        Me.Invoke("SetSecurityAreaConfiguration", New Object() {sessionId, securityAreaConfiguration})
+    End Sub
+    
+    '''<remarks/>
     Public Function BeginSetSecurityAreaConfiguration(ByVal sessionId As String, ByVal securityAreaConfiguration As SecurityAreaConfiguration, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         ' The operation name string must match the name of the SoapDocumentMethod-attributed
         ' method in this class, and the object array must list arguments in that method's
