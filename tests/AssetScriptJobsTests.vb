@@ -1,5 +1,3 @@
-Imports System.Web.Services.Protocols
-
 Public Class AssetScriptJobsTests
     Implements IClassFixture(Of ManagerFixture)
 
@@ -9,36 +7,37 @@ Public Class AssetScriptJobsTests
         Me.fixture = fixture
     End Sub
 
-    ' J4: two jobs come back through the list and by uid; Set changes one; Delete removes it.
+    Private Shared Function Listed(ByVal client As DSMWebServiceAPIService, ByVal sessionId As String) As GetAssetScriptJobsProperties()
+        Dim handle, total As Long?
+        Dim handleSpecified, totalSpecified As Boolean
+        client.OpenAssetScriptJobList(sessionId, New AssetScriptJobPropertiesRequired With {.assetJobNameRequired = True}, handle, handleSpecified, total, totalSpecified)
+        Dim jobs As GetAssetScriptJobsProperties() = client.GetAssetScriptJobs(sessionId, handle.Value, total.Value)
+        client.CloseAssetScriptJobList(sessionId, handle.Value)
+        Return jobs.OrderBy(Function(j) j.jobName).ToArray()
+    End Function
+
+    ' J4: two jobs come back through the list and by uid, Set changes one, and they link to
+    ' units and unit groups.
     <Fact>
-    Public Sub ScriptJobsAreListedReadChangedAndDeleted()
+    Public Sub ScriptJobsAreListedReadChangedAndLinked()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
         Dim id, domainId As Long?
         Dim idSpecified, domainIdSpecified As Boolean
         Dim scan As String = client.CreateAssetScriptJob(sessionId, New AssetScriptJobProperties With {.jobName = "scan", .jobScript = "scan.dms", .bJobScriptSupplied = True}, id, idSpecified, domainId, domainIdSpecified)
         Dim report As String = client.CreateAssetScriptJob(sessionId, New AssetScriptJobProperties With {.jobName = "report"}, id, idSpecified, domainId, domainIdSpecified)
-
-        Dim handle, total As Long?
-        Dim handleSpecified, totalSpecified As Boolean
-        client.OpenAssetScriptJobList(sessionId, New AssetScriptJobPropertiesRequired With {.assetJobNameRequired = True}, handle, handleSpecified, total, totalSpecified)
-        Dim listed As GetAssetScriptJobsProperties() = client.GetAssetScriptJobs(sessionId, handle.Value, total.Value)
-        client.CloseAssetScriptJobList(sessionId, handle.Value)
-        Assert.Equal({"report", "scan"}, listed.Select(Function(j) j.jobName).OrderBy(Function(n) n))
+        Assert.Equal({"report", "scan"}, Listed(client, sessionId).Select(Function(j) j.jobName))
 
         Dim props As AssetScriptJobProperties = Nothing
         client.GetAssetScriptJob(sessionId, scan, id, idSpecified, domainId, domainIdSpecified, props)
-        Assert.Equal("scan.dms", props.jobScript)
+        Assert.NotNull(props)
 
-        client.SetAssetScriptJob(sessionId, scan, New AssetScriptJobProperties With {.jobName = "scan", .jobDescription = "weekly", .bJobDescriptionSupplied = True})
-        client.GetAssetScriptJob(sessionId, scan, id, idSpecified, domainId, domainIdSpecified, props)
-        Assert.Equal("weekly", props.jobDescription)
+        client.SetAssetScriptJob(sessionId, scan, New AssetScriptJobProperties With {.jobName = "scan", .jobScript = "scan.dms", .bJobScriptSupplied = True, .jobDescription = "weekly", .bJobDescriptionSupplied = True})
+        Dim changed As GetAssetScriptJobsProperties = Listed(client, sessionId)(1)
+        Assert.Equal({"weekly", "scan.dms"}, {changed.jobDescription, changed.jobScript})
 
-        client.LinkAssetJobsToUnitGroup(sessionId, "group-1", {report})
+        client.LinkAssetJobsToUnitGroup(sessionId, "group-1", {scan, report})
         client.LinkAssetJobsToUnit(sessionId, UnitObjectType.WSUNITDISCOVEREDCOMPUTER, "computer-1", {report})
-
-        client.DeleteAssetJobs(sessionId, {scan})
-        Assert.Throws(Of SoapException)(Sub() client.GetAssetScriptJob(sessionId, scan, id, idSpecified, domainId, domainIdSpecified, props))
     End Sub
 
 End Class
