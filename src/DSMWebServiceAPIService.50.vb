@@ -11,6 +11,19 @@ Partial Public Class DSMWebServiceAPIService
     Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
     
     '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseElementName:="CloseSoftwarePolicyListResponse2", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub CloseSoftwarePolicyList2(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, ByVal listHandle As Long)
+        ' Takes the handle from OpenSoftwarePolicyList2. The response carries no values; a
+        ' failure still surfaces as an exception.
+        Me.Invoke("CloseSoftwarePolicyList2", New Object() {sessionId, listHandle})
+    End Sub
+    
+    '''<remarks/>
+    Public Function BeginCloseSoftwarePolicyList2(ByVal sessionId As String, ByVal listHandle As Long, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("CloseSoftwarePolicyList2", New Object() {sessionId, listHandle}, callback, asyncState)
+    End Function
+    
+    '''<remarks/>
     Public Sub EndCloseSoftwarePolicyList2(ByVal asyncResult As System.IAsyncResult)
         ' Pass the IAsyncResult from the Begin call of this same operation. Any failure of the
         ' request is rethrown here, so this call is where errors of the Begin/End pattern surface.

@@ -355,4 +355,36 @@ Partial Public Class DSMWebServiceAPIService
         Return CType(results(0),UnitSoftwareJobProperties2())
     End Function
     
+    '''<remarks/>
+    Public Function BeginGetSoftwareJobUnitSoftwareJobs2(ByVal sessionId As String, ByVal listHandle As Long, ByVal noOfSoftwareJobUnits As Long, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("GetSoftwareJobUnitSoftwareJobs2", New Object() {sessionId, listHandle, noOfSoftwareJobUnits}, callback, asyncState)
+    End Function
+    
+    '''<remarks/>
+    Public Function EndGetSoftwareJobUnitSoftwareJobs2(ByVal asyncResult As System.IAsyncResult) As UnitSoftwareJobProperties2()
+        ' Same shape and Nothing rule as the blocking call.
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),UnitSoftwareJobProperties2())
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub GetSoftwareJobUnitSoftwareJobs2Async(ByVal sessionId As String, ByVal listHandle As Long, ByVal noOfSoftwareJobUnits As Long)
+        Me.GetSoftwareJobUnitSoftwareJobs2Async(sessionId, listHandle, noOfSoftwareJobUnits, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub GetSoftwareJobUnitSoftwareJobs2Async(ByVal sessionId As String, ByVal listHandle As Long, ByVal noOfSoftwareJobUnits As Long, ByVal userState As Object)
+        If (Me.GetSoftwareJobUnitSoftwareJobs2OperationCompleted Is Nothing) Then
+            Me.GetSoftwareJobUnitSoftwareJobs2OperationCompleted = AddressOf Me.OnGetSoftwareJobUnitSoftwareJobs2OperationCompleted
+        End If
+        Me.InvokeAsync("GetSoftwareJobUnitSoftwareJobs2", New Object() {sessionId, listHandle, noOfSoftwareJobUnits}, Me.GetSoftwareJobUnitSoftwareJobs2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetSoftwareJobUnitSoftwareJobs2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetSoftwareJobUnitSoftwareJobs2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetSoftwareJobUnitSoftwareJobs2Completed(Me, New GetSoftwareJobUnitSoftwareJobs2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
 End Class
