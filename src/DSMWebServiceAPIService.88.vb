@@ -37,6 +37,15 @@ Partial Public Class DSMWebServiceAPIService
         End If
     End Sub
     
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function CreateAddedProcedureWithNewFiles2(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal softwarePackageId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal basedOnProcedureId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal procedureProperties As CreateAddedProcedureWithNewFilesProperties2, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sourcePath As String, ByVal sourceOnManager As Boolean) As <System.Xml.Serialization.XmlElementAttribute("procedureId", IsNullable:=true)> String
+        ' The same request and reply as CreateAddedProcedureWithNewFiles, with the version 2
+        ' properties.
+        Dim results() As Object = Me.Invoke("CreateAddedProcedureWithNewFiles2", New Object() {sessionId, softwarePackageId, basedOnProcedureId, procedureProperties, sourcePath, sourceOnManager})
+        Return CType(results(0),String)
+    End Function
+    
     Public Function BeginCreateAddedProcedureWithNewFiles2(ByVal sessionId As String, ByVal softwarePackageId As String, ByVal basedOnProcedureId As String, ByVal procedureProperties As CreateAddedProcedureWithNewFilesProperties2, ByVal sourcePath As String, ByVal sourceOnManager As Boolean, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         ' Returns at once. The reply is read later by EndCreateAddedProcedureWithNewFiles2,
         ' and asyncState comes back on the IAsyncResult.
