@@ -7,6 +7,34 @@ Imports System.Xml.Serialization
 Partial Public Class DSMWebServiceAPIService
     Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
     
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub OpenUnitUnitGroupList(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal unitId As String, ByVal unitType As UnitType, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal unitGroupPropertiesRequired As UnitGroupPropertiesRequired, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByRef OpenListHandle As System.Nullable(Of Long), <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true), System.Xml.Serialization.XmlIgnoreAttribute()> ByRef OpenListHandleSpecified As Boolean, <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByRef totalNoOfUnitGroups As System.Nullable(Of Long), <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true), System.Xml.Serialization.XmlIgnoreAttribute()> ByRef totalNoOfUnitGroupsSpecified As Boolean)
+        ' unitType is an enum, a value type, so it is always sent. Only the first four
+        ' parameters go into the request; the ByRef ones are outputs.
+        Dim results() As Object = Me.Invoke("OpenUnitUnitGroupList", New Object() {sessionId, unitId, unitType, unitGroupPropertiesRequired})
+        ' Reply order is handle, flag, total, flag.
+        OpenListHandle = CType(results(0),System.Nullable(Of Long))
+        OpenListHandleSpecified = CType(results(1),Boolean)
+        totalNoOfUnitGroups = CType(results(2),System.Nullable(Of Long))
+        totalNoOfUnitGroupsSpecified = CType(results(3),Boolean)
+    End Sub
+    
+    '''<remarks/>
+    Public Function BeginOpenUnitUnitGroupList(ByVal sessionId As String, ByVal unitId As String, ByVal unitType As UnitType, ByVal unitGroupPropertiesRequired As UnitGroupPropertiesRequired, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("OpenUnitUnitGroupList", New Object() {sessionId, unitId, unitType, unitGroupPropertiesRequired}, callback, asyncState)
+    End Function
+    
+    '''<remarks/>
+    Public Sub EndOpenUnitUnitGroupList(ByVal asyncResult As System.IAsyncResult, ByRef OpenListHandle As System.Nullable(Of Long), ByRef OpenListHandleSpecified As Boolean, ByRef totalNoOfUnitGroups As System.Nullable(Of Long), ByRef totalNoOfUnitGroupsSpecified As Boolean)
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        ' Same positional layout as the synchronous reply.
+        OpenListHandle = CType(results(0),System.Nullable(Of Long))
+        OpenListHandleSpecified = CType(results(1),Boolean)
+        totalNoOfUnitGroups = CType(results(2),System.Nullable(Of Long))
+        totalNoOfUnitGroupsSpecified = CType(results(3),Boolean)
+    End Sub
+    
     Public Overloads Sub OpenUnitUnitGroupListAsync(ByVal sessionId As String, ByVal unitId As String, ByVal unitType As UnitType, ByVal unitGroupPropertiesRequired As UnitGroupPropertiesRequired)
         ' This overload passes Nothing as userState, so calls made through it cannot be told
         ' apart by CancelAsync.

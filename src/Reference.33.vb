@@ -697,7 +697,7 @@ Public Delegate Sub SealSoftwarePoliciesCompletedEventHandler(ByVal sender As Ob
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
-Public Delegate Sub SearchComputerPropertyCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+Public Delegate Sub SearchComputerPropertyCompletedEventHandler(ByVal sender As Object, ByVal e As SearchComputerPropertyCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _

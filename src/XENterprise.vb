@@ -1025,6 +1025,30 @@ Public Class FindComputerCompletedEventArgs
 End Class
 
 ''' <summary>
+''' Result for SearchComputerProperty: the ids of the matching computers, an array at index 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"), _
+ System.Diagnostics.DebuggerStepThroughAttribute(), _
+ System.ComponentModel.DesignerCategoryAttribute("code")> _
+Public Class SearchComputerPropertyCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+
+    Private results() As Object
+
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+
+    Public ReadOnly Property Result() As String()
+        Get
+            Me.RaiseExceptionIfNecessary()
+            Return CType(Me.results(0), String())
+        End Get
+    End Property
+End Class
+
+''' <summary>
 ''' Same three-slot layout as FindUserAccountCompletedEventArgs: 0 array, 1 count, 2 count flag.
 ''' </summary>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"), _
