@@ -1,0 +1,84 @@
+Imports System.Web.Services.Protocols
+
+Public Class ComputersUsersGroupsQueriesTests
+    Implements IClassFixture(Of ManagerFixture)
+
+    Private ReadOnly fixture As ManagerFixture
+
+    Public Sub New(ByVal fixture As ManagerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    Private Shared Function NewComputer(ByVal client As DSMWebServiceAPIService, ByVal sessionId As String, ByVal hostName As String) As String
+        Return client.CreateComputer(sessionId, New CreateComputerProperties() With {.computerHostName = hostName, .computerPrimaryNetworkAddress = "10.0.0.1"})
+    End Function
+
+    ' J9: the query list of a unit opens, pages and closes; a closed handle is refused.
+    <Fact>
+    Public Sub UnitQueryListOpensPagesAndCloses()
+        Dim client As DSMWebServiceAPIService = fixture.NewClient()
+        Dim sessionId As String = fixture.Login(client)
+        Dim computerId As String = NewComputer(client, sessionId, "j9-host")
+        Dim handle As Long?, handleSet As Boolean, total As Long?, totalSet As Boolean
+        client.OpenUnitQueryList(sessionId, computerId, New UnitQueryPropertiesRequired() With {.queryIdRequired = True, .queryNameRequired = True}, handle, handleSet, total, totalSet)
+        Assert.True(handleSet)
+        Dim page As UnitQueryProperties() = client.GetUnitQueries(sessionId, handle.Value, 10)
+        Assert.Equal(total.GetValueOrDefault(), CLng(If(page Is Nothing, 0, page.Length)))
+        client.CloseUnitQueryList(sessionId, handle.Value)
+        Assert.Throws(Of SoapException)(Sub() client.GetUnitQueries(sessionId, handle.Value, 10))
+        client.Logout(sessionId)
+    End Sub
+
+    ' J10: FindUserProfile finds a profile made with CreateUserProfile; FindUserAccount finds no
+    ' account under a name never made.
+    <Fact>
+    Public Sub FindUserProfileFindsCreatedProfile()
+        Dim client As DSMWebServiceAPIService = fixture.NewClient()
+        Dim sessionId As String = fixture.Login(client)
+        client.CreateUserProfile(sessionId, New CreateUserProfileProperties() With {.userProfileName = "j10-profile"})
+        Dim total As Long?, totalSet As Boolean
+        Dim profiles As UserProfileProperties() = client.FindUserProfile(sessionId, "j10-profile", 10, New UserProfilePropertiesRequired(), total, totalSet)
+        Assert.Single(profiles)
+        Assert.Equal(1L, total.Value)
+        Dim accounts As UserAccountProperties() = client.FindUserAccount(sessionId, "j10-nobody", 10, New UserAccountPropertiesRequired(), total, totalSet)
+        Assert.True(accounts Is Nothing OrElse accounts.Length = 0)
+        client.Logout(sessionId)
+    End Sub
+
+    ' J11: the unit member list of a unit group with linked computers opens, pages and closes,
+    ' its total agreeing with what it pages; the unit's group list opens through Begin/End.
+    <Fact>
+    Public Sub UnitGroupUnitMemberListPagesItsTotal()
+        Dim client As DSMWebServiceAPIService = fixture.NewClient()
+        Dim sessionId As String = fixture.Login(client)
+        Dim groupId As String = client.CreateUnitGroup(sessionId, Nothing, New CreateUnitGroupProperties() With {.groupLabel = "j11-group"})
+        Dim computerIds As String() = {NewComputer(client, sessionId, "j11-a"), NewComputer(client, sessionId, "j11-b")}
+        client.LinkComputersToUnitGroup(sessionId, groupId, computerIds)
+        Dim handle As Long?, handleSet As Boolean, total As Long?, totalSet As Boolean
+        client.OpenUnitGroupUnitMembersList(sessionId, groupId, Nothing, New UnitPropertiesRequired(), handle, handleSet, total, totalSet)
+        Assert.True(handleSet AndAlso totalSet)
+        Dim page As UnitProperties() = client.GetUnitGroupUnitMembers(sessionId, handle.Value, 10)
+        Assert.Equal(total.Value, CLng(page.Length))
+        client.CloseUnitGroupUnitMembersList(sessionId, handle.Value)
+        Dim pending As IAsyncResult = client.BeginOpenUnitUnitGroupList(sessionId, computerIds(0), UnitType.WSUNITDISCOVEREDCOMPUTER, New UnitGroupPropertiesRequired(), Nothing, Nothing)
+        client.EndOpenUnitUnitGroupList(pending, handle, handleSet, total, totalSet)
+        Assert.True(handleSet)
+        client.CloseUnitUnitGroupList(sessionId, handle.Value)
+        client.Logout(sessionId)
+    End Sub
+
+    ' J12: FindComputer finds a computer made with CreateComputer by its host name.
+    <Fact>
+    Public Sub FindComputerFindsCreatedComputer()
+        Dim client As DSMWebServiceAPIService = fixture.NewClient()
+        Dim sessionId As String = fixture.Login(client)
+        NewComputer(client, sessionId, "j12-host")
+        Dim total As Long?, totalSet As Boolean
+        Dim found As ComputerProperties() = client.FindComputer(sessionId, "j12-host", 10, New ComputerPropertiesRequired() With {.computerHostNameRequired = True}, total, totalSet)
+        Assert.Equal("j12-host", Assert.Single(found).computerHostName)
+        Assert.True(totalSet)
+        Assert.Equal(1L, total.Value)
+        client.Logout(sessionId)
+    End Sub
+
+End Class
