@@ -424,4 +424,34 @@ Partial Public Class DSMWebServiceAPIService
         Me.Invoke("AssignOSIMTargetsToBootServer", New Object() {sessionId, bootServer, osimTargetMACAddress})
     End Sub
     
+    '''<remarks/>
+    Public Function BeginAssignOSIMTargetsToBootServer(ByVal sessionId As String, ByVal bootServer As String, ByVal osimTargetMACAddress() As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("AssignOSIMTargetsToBootServer", New Object() {sessionId, bootServer, osimTargetMACAddress}, callback, asyncState)
+    End Function
+    
+    '''<remarks/>
+    Public Sub EndAssignOSIMTargetsToBootServer(ByVal asyncResult As System.IAsyncResult)
+        Me.EndInvoke(asyncResult)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub AssignOSIMTargetsToBootServerAsync(ByVal sessionId As String, ByVal bootServer As String, ByVal osimTargetMACAddress() As String)
+        Me.AssignOSIMTargetsToBootServerAsync(sessionId, bootServer, osimTargetMACAddress, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub AssignOSIMTargetsToBootServerAsync(ByVal sessionId As String, ByVal bootServer As String, ByVal osimTargetMACAddress() As String, ByVal userState As Object)
+        If (Me.AssignOSIMTargetsToBootServerOperationCompleted Is Nothing) Then
+            Me.AssignOSIMTargetsToBootServerOperationCompleted = AddressOf Me.OnAssignOSIMTargetsToBootServerOperationCompleted
+        End If
+        Me.InvokeAsync("AssignOSIMTargetsToBootServer", New Object() {sessionId, bootServer, osimTargetMACAddress}, Me.AssignOSIMTargetsToBootServerOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnAssignOSIMTargetsToBootServerOperationCompleted(ByVal arg As Object)
+        If (Not (Me.AssignOSIMTargetsToBootServerCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent AssignOSIMTargetsToBootServerCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
 End Class
