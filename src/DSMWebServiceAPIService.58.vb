@@ -410,10 +410,12 @@ Partial Public Class DSMWebServiceAPIService
         Me.EndInvoke(asyncResult)
     End Sub
     
+    '''<remarks/>
     Public Overloads Sub DeleteSecurityAreasAsync(ByVal sessionId As String, ByVal areaIds() As String)
         Me.DeleteSecurityAreasAsync(sessionId, areaIds, Nothing)
     End Sub
     
+    '''<remarks/>
     Public Overloads Sub DeleteSecurityAreasAsync(ByVal sessionId As String, ByVal areaIds() As String, ByVal userState As Object)
         If (Me.DeleteSecurityAreasOperationCompleted Is Nothing) Then
             Me.DeleteSecurityAreasOperationCompleted = AddressOf Me.OnDeleteSecurityAreasOperationCompleted
