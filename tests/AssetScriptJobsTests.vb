@@ -1,3 +1,5 @@
+Imports System.Web.Services.Protocols
+
 Public Class AssetScriptJobsTests
     Implements IClassFixture(Of ManagerFixture)
 
@@ -17,7 +19,7 @@ Public Class AssetScriptJobsTests
     End Function
 
     ' J4: two jobs come back through the list and by uid, Set changes one, and they link to
-    ' units and unit groups.
+    ' units and unit groups; a deleted one is gone.
     <Fact>
     Public Sub ScriptJobsAreListedReadChangedAndLinked()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
@@ -30,14 +32,17 @@ Public Class AssetScriptJobsTests
 
         Dim props As AssetScriptJobProperties = Nothing
         client.GetAssetScriptJob(sessionId, scan, id, idSpecified, domainId, domainIdSpecified, props)
-        Assert.NotNull(props)
+        Assert.Equal("scan.dms", props.jobScript)
 
-        client.SetAssetScriptJob(sessionId, scan, New AssetScriptJobProperties With {.jobName = "scan", .jobScript = "scan.dms", .bJobScriptSupplied = True, .jobDescription = "weekly", .bJobDescriptionSupplied = True})
+        client.SetAssetScriptJob(sessionId, scan, New AssetScriptJobProperties With {.jobName = "scan", .jobDescription = "weekly", .bJobDescriptionSupplied = True})
         Dim changed As GetAssetScriptJobsProperties = Listed(client, sessionId)(1)
         Assert.Equal({"weekly", "scan.dms"}, {changed.jobDescription, changed.jobScript})
 
         client.LinkAssetJobsToUnitGroup(sessionId, "group-1", {scan, report})
         client.LinkAssetJobsToUnit(sessionId, UnitObjectType.WSUNITDISCOVEREDCOMPUTER, "computer-1", {report})
+
+        client.DeleteAssetJobs(sessionId, {scan})
+        Assert.Throws(Of SoapException)(Sub() client.GetAssetScriptJob(sessionId, scan, id, idSpecified, domainId, domainIdSpecified, props))
     End Sub
 
 End Class

@@ -35,7 +35,7 @@ Public Class PoliciesAndJobContainersTests
     End Sub
 
     ' J14: the unit job page arrives through GetSoftwareJobUnitSoftwareJobs2Completed; the parent
-    ' container list triple is answered.
+    ' container list triple is answered; a container's priority is set.
     <Fact>
     Public Sub UnitJobsArriveAsyncAndParentContainerCallsAnswer()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
@@ -59,6 +59,9 @@ Public Class PoliciesAndJobContainersTests
         Assert.True(handleSpecified)
         Assert.Empty(If(client.GetParentSoftwareJobContainers2(sessionId, handle.Value, 10), New SoftwareJobContainerProperties2() {}))
         client.CloseParentSoftwareJobContainerList2(sessionId, handle.Value)
+
+        Dim containerId As String = client.CreateSoftwareJobContainer(sessionId, New CreateSoftwareJobContainerProperties With {.name = "container", .nameSupplied = True})
+        client.SetSoftwareJobContainerPriority(sessionId, containerId, 3)
     End Sub
 
 End Class

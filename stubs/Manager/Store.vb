@@ -47,6 +47,20 @@ Friend Class Store
                     If id IsNot Nothing Then reply(op.ResultName) = Build(result, noun, id, Find(noun, id))
                 ElseIf byName AndAlso result IsNot Nothing AndAlso result.IsArray Then
                     Search(noun, op, sent, reply)
+                ElseIf result Is Nothing AndAlso op.ReplyMembers.Any() Then
+                    ' The object comes back through the ByRef outputs: a properties object
+                    ' among them, and those named like a kept value.
+                    Dim id = Target(noun, op, sent, byName)
+                    If id IsNot Nothing Then
+                        Dim kept = Find(noun, id)
+                        For Each m In op.ReplyMembers
+                            If Operation.IsBag(m.MemberType) Then
+                                reply(m.MemberName) = Build(m.MemberType, noun, id, kept)
+                            ElseIf kept.ContainsKey(m.MemberName) Then
+                                op.Put(reply, m.MemberName, kept(m.MemberName))
+                            End If
+                        Next
+                    End If
                 End If
             Case "Set"
                 Dim id = Target(noun, op, sent, byName)
@@ -64,10 +78,9 @@ Friend Class Store
                     If id IsNot Nothing Then ids = {id}
                 End If
                 If ids IsNot Nothing Then
-                    Dim kept = OfKind(kind)
-                    If ids.Any(Function(i) i Is Nothing OrElse Not kept.ContainsKey(i)) Then Throw New Fault("unknown id")
+                    If ids.Any(Function(i) i Is Nothing OrElse Not OfKind(Holder(kind, i)).ContainsKey(i)) Then Throw New Fault("unknown id")
                     For Each i In ids
-                        kept.Remove(i)
+                        OfKind(Holder(kind, i)).Remove(i)
                     Next
                 End If
             Case "Open"
@@ -125,8 +138,15 @@ Friend Class Store
 
     Private Function Find(ByVal kind As String, ByVal id As String) As Dictionary(Of String, Object)
         Dim kept As Dictionary(Of String, Object) = Nothing
-        If Not OfKind(kind).TryGetValue(id, kept) Then Throw New Fault("unknown id")
+        If Not OfKind(Holder(kind, id)).TryGetValue(id, kept) Then Throw New Fault("unknown id")
         Return kept
+    End Function
+
+    ' The kind that holds id: kind itself where it does, else the one that does (ids are
+    ' unique across the store; operations name a kind by different nouns), else kind.
+    Private Function Holder(ByVal kind As String, ByVal id As String) As String
+        If id Is Nothing OrElse OfKind(kind).ContainsKey(id) Then Return kind
+        Return If(Objects.Keys.FirstOrDefault(Function(k) Objects(k).ContainsKey(id)), kind)
     End Function
 
     Private Function ListFor(ByVal handle As Object) As Queue(Of Entry)
@@ -192,14 +212,15 @@ Friend Class Store
     End Sub
 
     ' The values a call sends, by name: each sent value but the session's, the properties of
-    ' a sent object in its place; with onlySupplied, only those whose ...Supplied flag is True.
+    ' a sent object in its place; with onlySupplied, only those whose ...Supplied (or
+    ' b...Supplied) flag is True.
     Private Shared Function Values(ByVal op As Operation, ByVal sent As Dictionary(Of String, Object), ByVal onlySupplied As Boolean) As Dictionary(Of String, Object)
         Dim kept As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         For Each m In op.RequestMembers.Skip(1)
             Dim value = sent(m.MemberName)
             If value IsNot Nothing AndAlso Operation.IsBag(value.GetType()) Then
                 For Each p In value.GetType().GetProperties()
-                    Dim flag = value.GetType().GetProperty(p.Name & "Supplied")
+                    Dim flag = If(value.GetType().GetProperty(p.Name & "Supplied"), value.GetType().GetProperty("b" & Char.ToUpper(p.Name(0)) & p.Name.Substring(1) & "Supplied"))
                     If Not onlySupplied OrElse flag Is Nothing OrElse CBool(flag.GetValue(value)) Then kept(p.Name) = p.GetValue(value)
                 Next
             Else
@@ -214,7 +235,7 @@ Friend Class Store
         Dim built = Array.CreateInstance(arrayType.GetElementType(), items.Count)
         For i = 0 To items.Count - 1
             Dim kept As Dictionary(Of String, Object) = Nothing
-            OfKind(items(i).Kind).TryGetValue(items(i).Id, kept)
+            OfKind(Holder(items(i).Kind, items(i).Id)).TryGetValue(items(i).Id, kept)
             built.SetValue(Build(arrayType.GetElementType(), items(i).Kind, items(i).Id, If(kept, New Dictionary(Of String, Object))), i)
         Next
         Return built
