@@ -45,8 +45,8 @@ Public Class ComputersUsersGroupsQueriesTests
         client.Logout(sessionId)
     End Sub
 
-    ' J11: the unit member list of a unit group with linked computers opens, pages and closes,
-    ' its total agreeing with what it pages; the unit's group list opens through Begin/End.
+    ' J11: the unit member list of a unit group lists its two linked computers; a computer's
+    ' group list, opened through Begin/End, holds the group.
     <Fact>
     Public Sub UnitGroupUnitMemberListPagesItsTotal()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
@@ -56,13 +56,12 @@ Public Class ComputersUsersGroupsQueriesTests
         client.LinkComputersToUnitGroup(sessionId, groupId, computerIds)
         Dim handle As Long?, handleSet As Boolean, total As Long?, totalSet As Boolean
         client.OpenUnitGroupUnitMembersList(sessionId, groupId, Nothing, New UnitPropertiesRequired(), handle, handleSet, total, totalSet)
-        Assert.True(handleSet AndAlso totalSet)
-        Dim page As UnitProperties() = client.GetUnitGroupUnitMembers(sessionId, handle.Value, 10)
-        Assert.Equal(total.Value, CLng(page.Length))
+        Assert.Equal(2L, total.Value)
+        Assert.Equal(2, client.GetUnitGroupUnitMembers(sessionId, handle.Value, 10).Length)
         client.CloseUnitGroupUnitMembersList(sessionId, handle.Value)
         Dim pending As IAsyncResult = client.BeginOpenUnitUnitGroupList(sessionId, computerIds(0), UnitType.WSUNITDISCOVEREDCOMPUTER, New UnitGroupPropertiesRequired(), Nothing, Nothing)
         client.EndOpenUnitUnitGroupList(pending, handle, handleSet, total, totalSet)
-        Assert.True(handleSet)
+        Assert.Equal(1L, total.Value)
         client.CloseUnitUnitGroupList(sessionId, handle.Value)
         client.Logout(sessionId)
     End Sub

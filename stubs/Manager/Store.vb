@@ -187,17 +187,24 @@ Friend Class Store
     End Function
 
     ' The entries an Open...List call lists: the members of the container its first string
-    ' names where the noun starts with that container's kind (UnitGroup + ComputerMembers),
-    ' else every object of the kind.
+    ' names where the noun starts with that container's kind (UnitGroup + ComputerMembers), or
+    ' the containers that hold it (Unit + UnitGroup), else every object of the kind.
     Private Function Listed(ByVal kind As String, ByVal op As Operation, ByVal sent As Dictionary(Of String, Object)) As List(Of Entry)
         Dim first = op.RequestMembers.Skip(1).FirstOrDefault(Function(m) m.MemberType Is GetType(String))
         If first IsNot Nothing Then
             Dim container = Text.RegularExpressions.Regex.Replace(first.MemberName, "(Id|UUID|Uuid)$", "")
             If container <> first.MemberName AndAlso kind.Length > container.Length AndAlso kind.StartsWith(container, StringComparison.OrdinalIgnoreCase) Then
                 Dim memberKind = kind.Substring(container.Length).Replace("Members", "")
+                Dim id = CStr(sent(first.MemberName))
                 Dim linked As List(Of Entry) = Nothing
-                Members.TryGetValue(container & "|" & CStr(sent(first.MemberName)), linked)
-                Return If(linked, New List(Of Entry)).Where(Function(e) String.Equals(e.Kind, memberKind, StringComparison.OrdinalIgnoreCase)).ToList()
+                If Not Members.TryGetValue(container & "|" & id, linked) Then
+                    ' Not a container: the containers of the member kind that hold it.
+                    Return Members.Where(Function(p) p.Key.StartsWith(memberKind & "|", StringComparison.OrdinalIgnoreCase) AndAlso p.Value.Any(Function(e) e.Id = id)).
+                        Select(Function(p) New Entry With {.Kind = memberKind, .Id = p.Key.Substring(memberKind.Length + 1)}).ToList()
+                End If
+                ' A member kind that nothing is made or linked as (a unit) takes every member.
+                Dim known = Objects.ContainsKey(memberKind) OrElse Members.Values.Any(Function(l) l.Any(Function(e) String.Equals(e.Kind, memberKind, StringComparison.OrdinalIgnoreCase)))
+                Return linked.Where(Function(e) Not known OrElse String.Equals(e.Kind, memberKind, StringComparison.OrdinalIgnoreCase)).ToList()
             End If
         End If
         Return OfKind(kind).Keys.Select(Function(id) New Entry With {.Kind = kind, .Id = id}).ToList()
