@@ -42,14 +42,12 @@ Friend Class Store
                     Dim list = ListFor(sent("listHandle"))
                     Dim items = Enumerable.Range(0, CInt(Math.Max(0, Math.Min(CLng(sent(op.RequestMembers.Last().MemberName)), list.Count)))).Select(Function(i) list.Dequeue())
                     reply(op.ResultName) = Build(result, items)
-                ElseIf Operation.IsBag(result) Then
-                    Dim id = Target(noun, op, sent, byName)
-                    If id IsNot Nothing Then reply(op.ResultName) = Build(result, noun, id, Find(noun, id))
                 ElseIf byName AndAlso result IsNot Nothing AndAlso result.IsArray Then
                     Search(noun, op, sent, reply)
-                ElseIf result Is Nothing AndAlso op.ReplyMembers.Any() Then
-                    ' The object comes back through the ByRef outputs: a properties object
-                    ' among them, and those named like a kept value.
+                ElseIf Operation.IsBag(result) OrElse (result Is Nothing AndAlso op.ReplyMembers.Any()) Then
+                    ' The object comes back as the returned properties object, or through the
+                    ' ByRef outputs: a properties object among them, and those named like a
+                    ' kept value.
                     Dim id = Target(noun, op, sent, byName)
                     If id IsNot Nothing Then
                         Dim kept = Find(noun, id)
