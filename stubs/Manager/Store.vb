@@ -3,7 +3,7 @@
 
 Friend Class Store
 
-    Private Shared ReadOnly Verbs As String() = {"Create", "Get", "Set", "Delete", "Open", "Close", "Find", "Link", "Unlink"}
+    Private Shared ReadOnly Verbs As String() = {"Create", "Get", "Set", "Delete", "Open", "Close", "Find", "Search", "Link", "Unlink"}
 
     ' Kind -> id -> the object's values by property name.
     Private ReadOnly Objects As New Dictionary(Of String, Dictionary(Of String, Dictionary(Of String, Object)))(StringComparer.OrdinalIgnoreCase)
@@ -28,6 +28,11 @@ Friend Class Store
             Case "Create"
                 Dim idName = If(result Is GetType(String) OrElse result Is GetType(Long) OrElse result Is GetType(Integer), op.ResultName,
                                 op.ReplyMembers.Select(Function(m) m.MemberName).FirstOrDefault(Function(n) n.EndsWith("Id", StringComparison.OrdinalIgnoreCase)))
+                ' The members that the first array names (computerNames, computerUUIDS) are linked to it.
+                Dim listed = FirstArray(op, byName)
+                Dim memberKind = If(listed Is Nothing, Nothing, Text.RegularExpressions.Regex.Replace(listed.MemberName, "(Name|Id|UUID)?s$", "", Text.RegularExpressions.RegexOptions.IgnoreCase))
+                If memberKind IsNot Nothing Then memberKind = Char.ToUpper(memberKind(0)) & memberKind.Substring(1)
+                Dim memberIds = If(memberKind Is Nothing, Nothing, TargetIds(memberKind, op, sent, byName))
                 Dim id As String
                 If idName Is Nothing OrElse op.ReplyType(idName) Is GetType(String) Then
                     id = Guid.NewGuid().ToString()
@@ -36,14 +41,15 @@ Friend Class Store
                     id = CStr(LastNumber)
                 End If
                 OfKind(noun)(id) = Values(op, sent, False)
+                If memberIds IsNot Nothing Then Link(noun, id, memberKind, memberIds, True)
                 If idName IsNot Nothing Then op.Put(reply, idName, id)
             Case "Get"
                 If sent.ContainsKey("listHandle") AndAlso result IsNot Nothing AndAlso result.IsArray Then
                     Dim list = ListFor(sent("listHandle"))
                     Dim items = Enumerable.Range(0, CInt(Math.Max(0, Math.Min(CLng(sent(op.RequestMembers.Last().MemberName)), list.Count)))).Select(Function(i) list.Dequeue())
                     reply(op.ResultName) = Build(result, items)
-                ElseIf byName AndAlso result IsNot Nothing AndAlso result.IsArray Then
-                    Search(noun, op, sent, reply)
+                ElseIf result IsNot Nothing AndAlso result.IsArray AndAlso (byName OrElse IsPairs(result.GetElementType())) Then
+                    Search(noun, op, Sought(noun, op, sent), reply)
                 ElseIf Operation.IsBag(result) OrElse (result Is Nothing AndAlso op.ReplyMembers.Any()) Then
                     ' The object comes back as the returned properties object, or through the
                     ' ByRef outputs: a properties object among them, and those named like a
@@ -95,7 +101,14 @@ Friend Class Store
                     Lists.Remove(CLng(sent("listHandle")))
                 End If
             Case "Find"
-                Search(noun, op, sent, reply)
+                Search(noun, op, Sought(noun, op, sent), reply)
+            Case "Search"
+                ' Search<Kind>Property: the sent enum names the property (COMPUTERHOSTNAME: a
+                ' kept computerHostName), the sent string its value.
+                Dim kind = Text.RegularExpressions.Regex.Replace(noun, "Property$", "")
+                Dim named = op.RequestMembers.Skip(1).FirstOrDefault(Function(m) m.MemberType.IsEnum)
+                Dim value = op.RequestMembers.Skip(1).FirstOrDefault(Function(m) m.MemberType Is GetType(String))
+                If named IsNot Nothing AndAlso value IsNot Nothing Then Search(kind, op, Carried(sent(named.MemberName).ToString(), sent(value.MemberName)), reply)
             Case "Link", "Unlink"
                 Dim parts = Text.RegularExpressions.Regex.Match(noun, "^(\w+?)(To|From)([A-Z]\w*)$")
                 If parts.Success Then
@@ -103,24 +116,24 @@ Friend Class Store
                     Dim container = parts.Groups(3).Value
                     Dim containerId = Target(container, op, sent, byName)
                     Dim ids = TargetIds(memberKind, op, sent, byName)
-                    If containerId IsNot Nothing AndAlso ids IsNot Nothing Then
-                        Dim key = container & "|" & containerId
-                        If Not Members.ContainsKey(key) Then Members(key) = New List(Of Entry)
-                        Members(key).RemoveAll(Function(e) e.Kind = memberKind AndAlso ids.Contains(e.Id))
-                        If verb = "Link" Then Members(key).AddRange(ids.Select(Function(i) New Entry With {.Kind = memberKind, .Id = i}))
-                    End If
+                    If containerId IsNot Nothing AndAlso ids IsNot Nothing Then Link(container, containerId, memberKind, ids, verb = "Link")
                 End If
         End Select
     End Sub
 
-    ' Find<Kind> (and Get<Kind>ByName with a list for reply): the objects, or the id, whose
-    ' name is the one sent (the parameter <kind>Name, else the first ...Name).
-    Private Sub Search(ByVal kind As String, ByVal op As Operation, ByVal sent As Dictionary(Of String, Object), ByVal reply As Dictionary(Of String, Object))
+    ' What a Find<Kind> or a Get<Kind> with a list for reply looks for: the parameter
+    ' <kind>Name, else the first ...Name or ...Label, else the first string; Nothing where none.
+    Private Shared Function Sought(ByVal kind As String, ByVal op As Operation, ByVal sent As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        Dim nameMember = op.RequestMembers.Skip(1).Where(Function(m) m.MemberType Is GetType(String)).
+            OrderBy(Function(m) If(String.Equals(m.MemberName, kind & "Name", StringComparison.OrdinalIgnoreCase), 0, If(IsName(m.MemberName), 1, 2))).FirstOrDefault()
+        Return If(nameMember Is Nothing, Nothing, Carried(nameMember.MemberName, sent(nameMember.MemberName)))
+    End Function
+
+    ' The objects, or the id, that hold the values sought.
+    Private Sub Search(ByVal kind As String, ByVal op As Operation, ByVal sought As Dictionary(Of String, Object), ByVal reply As Dictionary(Of String, Object))
         Dim result = op.ReplyType(op.ResultName)
-        Dim nameMember = op.RequestMembers.Skip(1).Where(Function(m) m.MemberType Is GetType(String) AndAlso m.MemberName.EndsWith("Name", StringComparison.OrdinalIgnoreCase)).
-            OrderBy(Function(m) If(String.Equals(m.MemberName, kind & "Name", StringComparison.OrdinalIgnoreCase), 0, 1)).FirstOrDefault()
-        If nameMember Is Nothing Then Return
-        Dim found = OfKind(kind).Keys.Where(Function(id) HasName(kind, OfKind(kind)(id), nameMember.MemberName, CStr(sent(nameMember.MemberName)))).Select(Function(id) New Entry With {.Kind = kind, .Id = id}).ToList()
+        If sought Is Nothing Then Return
+        Dim found = Named(kind, sought).Select(Function(id) New Entry With {.Kind = kind, .Id = id}).ToList()
         If result Is GetType(String) Then
             reply(op.ResultName) = found.Select(Function(e) e.Id).FirstOrDefault()
         ElseIf result IsNot Nothing AndAlso result.IsArray Then
@@ -153,36 +166,77 @@ Friend Class Store
         Return list
     End Function
 
-    ' Whether an object's name (its kept "name", "<kind>Name" or the value named like the
-    ' parameter that sent the name) is name.
-    Private Shared Function HasName(ByVal kind As String, ByVal kept As Dictionary(Of String, Object), ByVal sentAs As String, ByVal name As String) As Boolean
-        Return {"name", kind & "Name", sentAs}.Any(Function(k) kept.ContainsKey(k) AndAlso Equals(kept(k), name))
+    ' The values that name an object, by the names they were sent under: a sent string, or
+    ' the strings that a sent object carries (unitGroupName, softwarePackageVersion).
+    Private Shared Function Carried(ByVal sentAs As String, ByVal value As Object) As Dictionary(Of String, Object)
+        If value Is Nothing OrElse Not Operation.IsBag(value.GetType()) Then Return New Dictionary(Of String, Object) From {{sentAs, value}}
+        Return value.GetType().GetProperties().Where(Function(p) p.PropertyType Is GetType(String) AndAlso Not String.IsNullOrEmpty(CStr(p.GetValue(value)))).
+            ToDictionary(Function(p) p.Name, Function(p) p.GetValue(value))
     End Function
 
-    Private Function IdOfName(ByVal kind As String, ByVal sentAs As String, ByVal name As String) As String
-        Dim id = OfKind(kind).Keys.FirstOrDefault(Function(i) HasName(kind, OfKind(kind)(i), sentAs, name))
+    Private Shared Function IsName(ByVal name As String) As Boolean
+        Return name.EndsWith("Name", StringComparison.OrdinalIgnoreCase) OrElse name.EndsWith("Label", StringComparison.OrdinalIgnoreCase)
+    End Function
+
+    ' Whether an object holds every value sought, each under the name it was sent under or
+    ' under one that ends in what follows the kind in that name (osimTargetMACAddress:
+    ' computerPrimaryMACAddress; COMPUTERHOSTNAME: computerHostName); where that is Name or
+    ' Label, any ...Name or ...Label names the object (unitGroupName: groupLabel).
+    Private Shared Function Holds(ByVal kind As String, ByVal kept As Dictionary(Of String, Object), ByVal sought As Dictionary(Of String, Object)) As Boolean
+        Return sought.Count > 0 AndAlso sought.All(Function(s) kept.Any(Function(k) Equals(k.Value, s.Value) AndAlso Keeps(kind, k.Key, s.Key)))
+    End Function
+
+    Private Shared Function Keeps(ByVal kind As String, ByVal keptAs As String, ByVal sentAs As String) As Boolean
+        Dim word = If(sentAs.Length > kind.Length AndAlso sentAs.StartsWith(kind, StringComparison.OrdinalIgnoreCase), sentAs.Substring(kind.Length), sentAs)
+        If {"Name", "Label"}.Contains(word, StringComparer.OrdinalIgnoreCase) Then Return IsName(keptAs)
+        Return keptAs.EndsWith(word, StringComparison.OrdinalIgnoreCase)
+    End Function
+
+    ' The ids of the kind's objects that hold the values sought; where the kind holds none,
+    ' those of any kind.
+    Private Function Named(ByVal kind As String, ByVal sought As Dictionary(Of String, Object)) As List(Of String)
+        Dim found = OfKind(kind).Where(Function(p) Holds(kind, p.Value, sought)).Select(Function(p) p.Key).ToList()
+        If found.Count = 0 Then found = Objects.Values.SelectMany(Function(o) o.Where(Function(p) Holds(kind, p.Value, sought)).Select(Function(p) p.Key)).ToList()
+        Return found
+    End Function
+
+    Private Function IdOfName(ByVal kind As String, ByVal sought As Dictionary(Of String, Object)) As String
+        Dim id = Named(kind, sought).FirstOrDefault()
         If id Is Nothing Then Throw New Fault("unknown id")
         Return id
     End Function
 
     ' The id a call names: a sent value called <kind>Id (or <kind>UUID), else its first string after the
-    ' session (a name, for a ...ByName operation); Nothing where it names none.
+    ' session (for a ...ByName operation, a name, or an object that carries names); Nothing where it names none.
     Private Function Target(ByVal kind As String, ByVal op As Operation, ByVal sent As Dictionary(Of String, Object), ByVal byName As Boolean) As String
         Dim id As Object = Nothing
         Dim kept = Values(op, sent, False)
         If Not byName AndAlso (kept.TryGetValue(kind & "Id", id) OrElse kept.TryGetValue(kind & "UUID", id)) AndAlso TypeOf id Is String Then Return CStr(id)
-        Dim first = op.RequestMembers.Skip(1).FirstOrDefault(Function(m) m.MemberType Is GetType(String))
+        Dim first = op.RequestMembers.Skip(1).FirstOrDefault(Function(m) m.MemberType Is GetType(String) OrElse (byName AndAlso Operation.IsBag(m.MemberType)))
         If first Is Nothing Then Return Nothing
-        Return If(byName, IdOfName(kind, first.MemberName, CStr(sent(first.MemberName))), If(CStr(sent(first.MemberName)), ""))
+        Return If(byName, IdOfName(kind, Carried(first.MemberName, sent(first.MemberName))), If(CStr(sent(first.MemberName)), ""))
     End Function
 
-    ' The ids a call names in its first array of strings (names, for a ...ByName operation).
+    ' The ids a call names in its first array (names, or objects that carry names, for a
+    ' ...ByName operation).
     Private Function TargetIds(ByVal kind As String, ByVal op As Operation, ByVal sent As Dictionary(Of String, Object), ByVal byName As Boolean) As String()
-        Dim first = op.RequestMembers.Skip(1).FirstOrDefault(Function(m) m.MemberType Is GetType(String()))
+        Dim first = FirstArray(op, byName)
         If first Is Nothing Then Return Nothing
-        Dim ids = If(CType(sent(first.MemberName), String()), New String() {})
-        Return If(byName, ids.Select(Function(n) IdOfName(kind, first.MemberName, n)).ToArray(), ids)
+        Dim items = If(CType(sent(first.MemberName), Array), New String() {}).Cast(Of Object)()
+        Return If(byName, items.Select(Function(n) IdOfName(kind, Carried(Singular(first.MemberName), n))).ToArray(), items.Cast(Of String)().ToArray())
     End Function
+
+    ' The first array of strings a call sends, or for a ...ByName operation of objects.
+    Private Shared Function FirstArray(ByVal op As Operation, ByVal byName As Boolean) As XmlReflectionMember
+        Return op.RequestMembers.Skip(1).FirstOrDefault(Function(m) m.MemberType Is GetType(String()) OrElse (byName AndAlso m.MemberType.IsArray AndAlso Operation.IsBag(m.MemberType.GetElementType())))
+    End Function
+
+    Private Sub Link(ByVal container As String, ByVal containerId As String, ByVal memberKind As String, ByVal ids As String(), ByVal keep As Boolean)
+        Dim key = container & "|" & containerId
+        If Not Members.ContainsKey(key) Then Members(key) = New List(Of Entry)
+        Members(key).RemoveAll(Function(e) e.Kind = memberKind AndAlso ids.Contains(e.Id))
+        If keep Then Members(key).AddRange(ids.Select(Function(i) New Entry With {.Kind = memberKind, .Id = i}))
+    End Sub
 
     ' The entries an Open...List call lists: the members of the container its first string
     ' names where the noun starts with that container's kind (UnitGroup + ComputerMembers), or
@@ -236,14 +290,26 @@ Friend Class Store
     End Function
 
     Private Function Build(ByVal arrayType As Type, ByVal entries As IEnumerable(Of Entry)) As Array
-        Dim items = entries.ToList()
+        Dim items = entries.Select(Function(e)
+                                       Dim kept As Dictionary(Of String, Object) = Nothing
+                                       OfKind(Holder(e.Kind, e.Id)).TryGetValue(e.Id, kept)
+                                       Return Tuple.Create(e.Kind, e.Id, If(kept, New Dictionary(Of String, Object)))
+                                   End Function).ToList()
+        If IsPairs(arrayType.GetElementType()) Then
+            ' The first object's kept values, a propertyName/propertyValue pair each.
+            items = items.Take(1).SelectMany(Function(t) t.Item3.Where(Function(p) p.Value IsNot Nothing)).
+                Select(Function(p) Tuple.Create("", CStr(Nothing), New Dictionary(Of String, Object) From {{"propertyName", p.Key}, {"propertyValue", p.Value}})).ToList()
+        End If
         Dim built = Array.CreateInstance(arrayType.GetElementType(), items.Count)
         For i = 0 To items.Count - 1
-            Dim kept As Dictionary(Of String, Object) = Nothing
-            OfKind(Holder(items(i).Kind, items(i).Id)).TryGetValue(items(i).Id, kept)
-            built.SetValue(Build(arrayType.GetElementType(), items(i).Kind, items(i).Id, If(kept, New Dictionary(Of String, Object))), i)
+            built.SetValue(Build(arrayType.GetElementType(), items(i).Item1, items(i).Item2, items(i).Item3), i)
         Next
         Return built
+    End Function
+
+    ' A class of name/value pairs (OSIMProperties).
+    Private Shared Function IsPairs(ByVal type As Type) As Boolean
+        Return type.GetProperty("propertyName") IsNot Nothing AndAlso type.GetProperty("propertyValue") IsNot Nothing
     End Function
 
     ' An object of the reply's type with each property that has a kept value of the same name,
