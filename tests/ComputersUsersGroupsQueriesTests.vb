@@ -66,17 +66,39 @@ Public Class ComputersUsersGroupsQueriesTests
         client.Logout(sessionId)
     End Sub
 
-    ' J12: FindComputer finds a computer made with CreateComputer by its host name.
+    ' J12: FindComputer finds a computer made with CreateComputer by its host name, and
+    ' SearchComputerProperty by COMPUTERHOSTNAME returns exactly its id.
     <Fact>
     Public Sub FindComputerFindsCreatedComputer()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
-        NewComputer(client, sessionId, "j12-host")
+        Dim computerId As String = NewComputer(client, sessionId, "j12-host")
         Dim total As Long?, totalSet As Boolean
         Dim found As ComputerProperties() = client.FindComputer(sessionId, "j12-host", 10, New ComputerPropertiesRequired() With {.computerHostNameRequired = True}, total, totalSet)
         Assert.Equal("j12-host", Assert.Single(found).computerHostName)
         Assert.True(totalSet)
         Assert.Equal(1L, total.Value)
+        Assert.Equal(New String() {computerId}, client.SearchComputerProperty(sessionId, PROPERTYTYPE.COMPUTERHOSTNAME, "j12-host"))
+        client.Logout(sessionId)
+    End Sub
+
+    ' J11: a unit group made by name with one computer, linked by name to a second, is found by
+    ' its name, and its computer member list holds both computers.
+    <Fact>
+    Public Sub UnitGroupByNameLinksComputersByName()
+        Dim client As DSMWebServiceAPIService = fixture.NewClient()
+        Dim sessionId As String = fixture.Login(client)
+        Dim computerIds As String() = {NewComputer(client, sessionId, "byname-1"), NewComputer(client, sessionId, "byname-2")}
+        Dim groupId As String = client.CreateUnitGroupByName(sessionId, Nothing, New CreateUnitGroupPropertiesByName() With {.groupLabel = "byname-group"}, {"byname-1"}, False)
+        client.LinkComputersToUnitGroupByName(sessionId, New UnitGroupPropertiesByName() With {.unitGroupName = "byname-group"}, {New ComputerPropertiesByName() With {.computerName = "byname-2"}})
+        Dim group As UnitGroupProperties = client.GetUnitGroupByName(sessionId, "byname-group", ObjectPreference.LOCALLY, New UnitGroupPropertiesRequired() With {.groupLabelRequired = True})
+        Assert.Equal("byname-group", group.groupLabel)
+        Dim handle As Long?, handleSet As Boolean, total As Long?, totalSet As Boolean
+        client.OpenUnitGroupComputerMembersList(sessionId, groupId, Nothing, New ComputerPropertiesRequired() With {.computerUUIDRequired = True}, handle, handleSet, total, totalSet)
+        Assert.Equal(2L, total.Value)
+        Dim members As ComputerProperties() = client.GetUnitGroupComputerMembers(sessionId, handle.Value, 10)
+        Assert.Equal(computerIds.OrderBy(Function(i) i), members.Select(Function(c) c.computerUUID).OrderBy(Function(i) i))
+        client.CloseUnitGroupComputerMembersList(sessionId, handle.Value)
         client.Logout(sessionId)
     End Sub
 

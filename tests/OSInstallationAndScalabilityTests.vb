@@ -11,7 +11,7 @@ Public Class OSInstallationAndScalabilityTests
 
     ' J5: a computer made with CreateOSIMComputer is kept by the stand-in, which answers its new
     ' id, through the blocking call and through the Async call's Completed event; the by-name
-    ' OS installation calls on it answer.
+    ' OS installation calls on it answer, and it is found again by its label with its MAC address.
     <Fact>
     Public Sub CreatedOSIMComputerGetsIdAndTakesByNameCalls()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
@@ -36,6 +36,8 @@ Public Class OSInstallationAndScalabilityTests
 
         client.RegisterComputerWithOSIMByName(sessionId, "osim-j5")
         client.AssignOSIMTargetsToBootServerByName(sessionId, "boot-server", New String() {"osim-j5"})
+        Dim targets As OSIMProperties() = client.GetOSIMTargetByName(sessionId, "osim-j5")
+        Assert.Contains(targets, Function(p) p.propertyName = "computerPrimaryMACAddress" AndAlso p.propertyValue = "00:11:22:33:44:55")
         client.Logout(sessionId)
     End Sub
 
