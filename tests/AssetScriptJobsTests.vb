@@ -18,7 +18,7 @@ Public Class AssetScriptJobsTests
         Return jobs.OrderBy(Function(j) j.jobName).ToArray()
     End Function
 
-    ' J4: two jobs come back through the list and by uid, Set changes one, and they link to
+    ' J4: two jobs come back, with their uids, through the list and by uid, Set changes one, and they link to
     ' units and unit groups; a deleted one is gone.
     <Fact>
     Public Sub ScriptJobsAreListedReadChangedAndLinked()
@@ -28,7 +28,9 @@ Public Class AssetScriptJobsTests
         Dim idSpecified, domainIdSpecified As Boolean
         Dim scan As String = client.CreateAssetScriptJob(sessionId, New AssetScriptJobProperties With {.jobName = "scan", .jobScript = "scan.dms", .bJobScriptSupplied = True}, id, idSpecified, domainId, domainIdSpecified)
         Dim report As String = client.CreateAssetScriptJob(sessionId, New AssetScriptJobProperties With {.jobName = "report"}, id, idSpecified, domainId, domainIdSpecified)
-        Assert.Equal({"report", "scan"}, Listed(client, sessionId).Select(Function(j) j.jobName))
+        Dim jobs As GetAssetScriptJobsProperties() = Listed(client, sessionId)
+        Assert.Equal({"report", "scan"}, jobs.Select(Function(j) j.jobName))
+        Assert.Equal({report, scan}, jobs.Select(Function(j) j.assetJobUid))
 
         Dim props As AssetScriptJobProperties = Nothing
         client.GetAssetScriptJob(sessionId, scan, id, idSpecified, domainId, domainIdSpecified, props)

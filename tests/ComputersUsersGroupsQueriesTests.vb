@@ -83,18 +83,18 @@ Public Class ComputersUsersGroupsQueriesTests
     End Sub
 
     ' J11: a unit group made by name with one computer, linked by name to a second, is found by
-    ' its name, and its computer member list holds both computers.
+    ' its name, and the member list of the id it comes back with holds both computers.
     <Fact>
     Public Sub UnitGroupByNameLinksComputersByName()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
         Dim computerIds As String() = {NewComputer(client, sessionId, "byname-1"), NewComputer(client, sessionId, "byname-2")}
-        Dim groupId As String = client.CreateUnitGroupByName(sessionId, Nothing, New CreateUnitGroupPropertiesByName() With {.groupLabel = "byname-group"}, {"byname-1"}, False)
+        client.CreateUnitGroupByName(sessionId, Nothing, New CreateUnitGroupPropertiesByName() With {.groupLabel = "byname-group"}, {"byname-1"}, False)
         client.LinkComputersToUnitGroupByName(sessionId, New UnitGroupPropertiesByName() With {.unitGroupName = "byname-group"}, {New ComputerPropertiesByName() With {.computerName = "byname-2"}})
         Dim group As UnitGroupProperties = client.GetUnitGroupByName(sessionId, "byname-group", ObjectPreference.LOCALLY, New UnitGroupPropertiesRequired() With {.groupLabelRequired = True})
         Assert.Equal("byname-group", group.groupLabel)
         Dim handle As Long?, handleSet As Boolean, total As Long?, totalSet As Boolean
-        client.OpenUnitGroupComputerMembersList(sessionId, groupId, Nothing, New ComputerPropertiesRequired() With {.computerUUIDRequired = True}, handle, handleSet, total, totalSet)
+        client.OpenUnitGroupComputerMembersList(sessionId, group.groupUUID, Nothing, New ComputerPropertiesRequired() With {.computerUUIDRequired = True}, handle, handleSet, total, totalSet)
         Assert.Equal(2L, total.Value)
         Dim members As ComputerProperties() = client.GetUnitGroupComputerMembers(sessionId, handle.Value, 10)
         Assert.Equal(computerIds.OrderBy(Function(i) i), members.Select(Function(c) c.computerUUID).OrderBy(Function(i) i))

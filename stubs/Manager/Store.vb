@@ -41,6 +41,9 @@ Friend Class Store
                     id = CStr(LastNumber)
                 End If
                 OfKind(noun)(id) = Values(op, sent, False)
+                ' Kept also under the element it comes back as where that names an id (assetJobUid).
+                Dim element = If(idName = op.ResultName, op.Method.ReturnParameter.GetCustomAttribute(Of XmlElementAttribute)()?.ElementName, idName)
+                If element IsNot Nothing AndAlso Text.RegularExpressions.Regex.IsMatch(element, "(Id|UUID|Uid)$", Text.RegularExpressions.RegexOptions.IgnoreCase) Then OfKind(noun)(id)(element) = id
                 If memberIds IsNot Nothing Then Link(noun, id, memberKind, memberIds, True)
                 If idName IsNot Nothing Then op.Put(reply, idName, id)
             Case "Get"
@@ -313,13 +316,15 @@ Friend Class Store
     End Function
 
     ' An object of the reply's type with each property that has a kept value of the same name,
-    ' and its <kind>Id (or <kind>UUID) property.
+    ' and its <kind>Id (or <kind>UUID) property, also where the words that end the kind name it
+    ' (groupUUID for UnitGroup).
     Private Shared Function Build(ByVal type As Type, ByVal kind As String, ByVal id As String, ByVal kept As Dictionary(Of String, Object)) As Object
         If Not Operation.IsBag(type) Then Return Operation.Fit(id, type)
         Dim built = Activator.CreateInstance(type)
         For Each p In type.GetProperties().Where(Function(x) x.CanWrite)
             Dim value As Object = Nothing
-            If {kind & "Id", kind & "UUID"}.Contains(p.Name, StringComparer.OrdinalIgnoreCase) Then value = id Else kept.TryGetValue(p.Name, value)
+            Dim stem = Text.RegularExpressions.Regex.Replace(p.Name, "(Id|UUID)$", "", Text.RegularExpressions.RegexOptions.IgnoreCase)
+            If stem <> p.Name AndAlso stem.Length > 0 AndAlso kind.EndsWith(stem, StringComparison.OrdinalIgnoreCase) AndAlso Char.IsUpper(kind(kind.Length - stem.Length)) Then value = id Else kept.TryGetValue(p.Name, value)
             value = Operation.Fit(value, p.PropertyType)
             If value IsNot Nothing Then
                 p.SetValue(built, value)
