@@ -173,46 +173,46 @@ Module Module1
                 Try
                     Runtime.InteropServices.Marshal.StructureToPtr(cbuff, sbufdesc.pBuffers, False)
                     ' The first call has no existing context and no input token. Only
-                    ' SEC_I_CONTINUE_NEEDED proceeds; any other status ends the method with no
-                    ' server call and no exception.
+                    ' SEC_I_CONTINUE_NEEDED proceeds; any other status throws Win32Exception
+                    ' with no server call.
                     rc = InitializeSecurityContext1(cred, IntPtr.Zero, Nothing, ISC_REQ.ISC_REQ_ALLOCATE_MEMORY, 0, SECURITY_DREP.SECURITY_NATIVE_DREP, newsbufdesc, 0, ctx, sbufdesc, atr, exp)
                     If rc = SEC_I_CONTINUE_NEEDED Then
                         Try
-                            cbuff = CType(Runtime.InteropServices.Marshal.PtrToStructure(sbufdesc.pBuffers, cbuff.GetType), SecBuffer)
-                            ' The upper bound is the length minus one, so a 40-byte token gives
-                            ' indices 0 to 39.
-                            ReDim inBuffer(cbuff.cbBuffer - 1)
-                            Runtime.InteropServices.Marshal.Copy(cbuff.pvBuffer, inBuffer, 0, inBuffer.Length)
-                        Finally
-                            ' Releases the SSPI-allocated token even when the copy fails; inBuffer
-                            ' already holds its own copy.
-                            FreeContextBuffer(cbuff.pvBuffer)
-                        End Try
-
-                        ' The token travels as base64 text. A Nothing strServerToken makes the
-                        ' next line throw ArgumentNullException.
-                        DSMClient.WSChallenge2(strSessionID, strManager, Nothing, intComponent, InternalCreateAuthenticationData(Convert.ToBase64String(inBuffer)), strServerToken)
-                        inBuffer = Convert.FromBase64String(strServerToken)
-
-                        ' Step 5 - New context from DSM Web Service challenge
-                        Dim cbuffServer As New SecBuffer
-                        cbuffServer.BufferType = SECBUFFER_TYPE.SECBUFFER_TOKEN
-                        cbuffServer.cbBuffer = inBuffer.Length
-                        cbuffServer.pvBuffer = Runtime.InteropServices.Marshal.AllocHGlobal(inBuffer.Length)
-                        Try
-                            Runtime.InteropServices.Marshal.Copy(inBuffer, 0, cbuffServer.pvBuffer, inBuffer.Length)
-
-                            Dim sbufServer As New SecBufferDesc
-                            sbufServer.cBuffers = 1
-                            sbufServer.ulVersion = SECBUFFER_VERSION
-                            sbufServer.pBuffers = Runtime.InteropServices.Marshal.AllocHGlobal(Runtime.InteropServices.Marshal.SizeOf(cbuffServer.GetType))
                             Try
-                                Runtime.InteropServices.Marshal.StructureToPtr(cbuffServer, sbufServer.pBuffers, False)
-                                ' Continues ctx with the server's challenge. Output goes into the
-                                ' same sbufdesc block, so the response token is read back from
-                                ' there again. Only SEC_E_OK is accepted.
-                                rc = InitializeSecurityContext2(cred, ctx, Nothing, ISC_REQ.ISC_REQ_ALLOCATE_MEMORY, 0, SECURITY_DREP.SECURITY_NATIVE_DREP, sbufServer, 0, newctx, sbufdesc, atr, exp)
+                                cbuff = CType(Runtime.InteropServices.Marshal.PtrToStructure(sbufdesc.pBuffers, cbuff.GetType), SecBuffer)
+                                ' The upper bound is the length minus one, so a 40-byte token gives
+                                ' indices 0 to 39.
+                                ReDim inBuffer(cbuff.cbBuffer - 1)
+                                Runtime.InteropServices.Marshal.Copy(cbuff.pvBuffer, inBuffer, 0, inBuffer.Length)
+                            Finally
+                                ' Releases the SSPI-allocated token even when the copy fails; inBuffer
+                                ' already holds its own copy.
+                                FreeContextBuffer(cbuff.pvBuffer)
+                            End Try
+
+                            ' The token travels as base64 text. A Nothing strServerToken makes the
+                            ' next line throw ArgumentNullException.
+                            DSMClient.WSChallenge2(strSessionID, strManager, Nothing, intComponent, InternalCreateAuthenticationData(Convert.ToBase64String(inBuffer)), strServerToken)
+                            inBuffer = Convert.FromBase64String(strServerToken)
+
+                            ' Step 5 - New context from DSM Web Service challenge
+                            Dim cbuffServer As New SecBuffer
+                            cbuffServer.BufferType = SECBUFFER_TYPE.SECBUFFER_TOKEN
+                            cbuffServer.cbBuffer = inBuffer.Length
+                            cbuffServer.pvBuffer = Runtime.InteropServices.Marshal.AllocHGlobal(inBuffer.Length)
+                            Try
+                                Runtime.InteropServices.Marshal.Copy(inBuffer, 0, cbuffServer.pvBuffer, inBuffer.Length)
+
+                                Dim sbufServer As New SecBufferDesc
+                                sbufServer.cBuffers = 1
+                                sbufServer.ulVersion = SECBUFFER_VERSION
+                                sbufServer.pBuffers = Runtime.InteropServices.Marshal.AllocHGlobal(Runtime.InteropServices.Marshal.SizeOf(cbuffServer.GetType))
                                 Try
+                                    Runtime.InteropServices.Marshal.StructureToPtr(cbuffServer, sbufServer.pBuffers, False)
+                                    ' Continues ctx with the server's challenge. Output goes into the
+                                    ' same sbufdesc block, so the response token is read back from
+                                    ' there again. Only SEC_E_OK is accepted.
+                                    rc = InitializeSecurityContext2(cred, ctx, Nothing, ISC_REQ.ISC_REQ_ALLOCATE_MEMORY, 0, SECURITY_DREP.SECURITY_NATIVE_DREP, sbufServer, 0, newctx, sbufdesc, atr, exp)
                                     If rc = SEC_E_OK Then
                                         Try
                                             cbuff = CType(Runtime.InteropServices.Marshal.PtrToStructure(sbufdesc.pBuffers, cbuff.GetType), SecBuffer)
@@ -224,23 +224,28 @@ Module Module1
 
                                         ' Step 7 - Final token exchange
                                         DSMClient.WSAuthenticate(strSessionID, strManager, intComponent, InternalCreateAuthenticationData(Convert.ToBase64String(outBuffer)), bolAuthenticated)
+                                        If Not bolAuthenticated Then
+                                            Throw New System.Security.Authentication.AuthenticationException("The manager did not authenticate the session.")
+                                        End If
                                     Else
                                         ' Carries the SSPI status code out to the Catch in
                                         ' DoUnifiedLogin.
                                         Throw New System.ComponentModel.Win32Exception(rc)
                                     End If
                                 Finally
-                                    ' Step 8 - Delete the Security Context to free resources
-                                    DeleteSecurityContext(ctx)
+                                    ' Frees run in reverse order of allocation, and each block is
+                                    ' released even if a later step threw.
+                                    Runtime.InteropServices.Marshal.FreeHGlobal(sbufServer.pBuffers)
                                 End Try
                             Finally
-                                ' Frees run in reverse order of allocation, and each block is
-                                ' released even if a later step threw.
-                                Runtime.InteropServices.Marshal.FreeHGlobal(sbufServer.pBuffers)
+                                Runtime.InteropServices.Marshal.FreeHGlobal(cbuffServer.pvBuffer)
                             End Try
                         Finally
-                            Runtime.InteropServices.Marshal.FreeHGlobal(cbuffServer.pvBuffer)
+                            ' Step 8 - Delete the Security Context to free resources
+                            DeleteSecurityContext(ctx)
                         End Try
+                    Else
+                        Throw New System.ComponentModel.Win32Exception(rc)
                     End If
                 Finally
                     ' Runs on every path, including when the first call did not return
