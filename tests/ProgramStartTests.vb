@@ -37,4 +37,14 @@ Public Class ProgramStartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DoUnifiedLoginFailsAndLogsOutWhenTheManagerDoesNotAuthorizeARound()
+        Using manager As New Manager()
+            manager.UnauthorizedComponents.Add(CompRequiresAuthentication.SDREQUIRESAUTHENTICATION)
+            manager.Start(0)
+            Assert.Throws(Of Security.Authentication.AuthenticationException)(Sub() Module1.DoUnifiedLogin(New DSMWebServiceAPIService(manager.Url), "manager", True, False, False))
+            Assert.Equal(0, manager.OpenSessionCount)
+        End Using
+    End Sub
+
 End Class

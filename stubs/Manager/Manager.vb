@@ -32,6 +32,9 @@ Public Class Manager
     ' WSAuthenticate for a component listed here faults "token refused".
     Public ReadOnly Property RefusedComponents As New List(Of CompRequiresAuthentication)
 
+    ' WSAuthenticate for a component listed here answers bAuthorized False.
+    Public ReadOnly Property UnauthorizedComponents As New List(Of CompRequiresAuthentication)
+
     Public ReadOnly Property Url As String
         Get
             Return UrlValue
@@ -174,9 +177,10 @@ Public Class Manager
             If RefusedComponents.Contains(component) OrElse Not session.Challenges.TryGetValue(component, challenge) OrElse
                given.Length < 8 OrElse Not given.Take(8).SequenceEqual(challenge) Then Throw New Fault(TokenRefused)
             session.Challenges.Remove(component)
-            session.Authenticated.Add(component)
-            If component = CompRequiresAuthentication.COREQUIRESAUTHENTICATION Then session.LoggedIn = True
-            op.Put(reply, "bAuthorized", True)
+            Dim authorized = Not UnauthorizedComponents.Contains(component)
+            If authorized Then session.Authenticated.Add(component)
+            If authorized AndAlso component = CompRequiresAuthentication.COREQUIRESAUTHENTICATION Then session.LoggedIn = True
+            op.Put(reply, "bAuthorized", authorized)
         Else
             Dim sessionId = CStr(sent(op.RequestMembers(0).MemberName))
             Dim session = SessionFor(sessionId)
