@@ -270,7 +270,7 @@ Partial Public Class DSMWebServiceAPIService
     '''<remarks/>
     Public Overloads Sub DeRegisterOSImageAsync(ByVal sessionId As String, ByVal osImage As String, ByVal userState As Object)
         If (Me.DeRegisterOSImageOperationCompleted Is Nothing) Then
-            ' OnDeRegisterOSImageOperationCompleted stands in DSMWebServiceAPIService.76.vb.
+            ' OnDeRegisterOSImageOperationCompleted stands in DSMWebServiceAPIService.OSImagesAndTargets.vb.
             Me.DeRegisterOSImageOperationCompleted = AddressOf Me.OnDeRegisterOSImageOperationCompleted
         End If
         Me.InvokeAsync("DeRegisterOSImage", New Object() {sessionId, osImage}, Me.DeRegisterOSImageOperationCompleted, userState)

@@ -148,7 +148,7 @@ Partial Public Class DSMWebServiceAPIService
     '''<remarks/>
     Public Overloads Sub CopyElementsToSoftwarePackageVolume2Async(ByVal sessionId As String, ByVal softwarePackageVolumeId As String, ByVal softwarePackageVolumeSubPath() As String, ByVal sourcePath As String, ByVal sourceOnManager As Boolean, ByVal userState As Object)
         ' OnCopyElementsToSoftwarePackageVolume2OperationCompleted stands in
-        ' DSMWebServiceAPIService.28.vb.
+        ' DSMWebServiceAPIService.SoftwareJobCreation.vb.
         If (Me.CopyElementsToSoftwarePackageVolume2OperationCompleted Is Nothing) Then
             Me.CopyElementsToSoftwarePackageVolume2OperationCompleted = AddressOf Me.OnCopyElementsToSoftwarePackageVolume2OperationCompleted
         End If

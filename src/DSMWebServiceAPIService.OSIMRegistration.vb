@@ -109,7 +109,7 @@ Partial Public Class DSMWebServiceAPIService
     '''<remarks/>
     Public Overloads Sub RegisterComputerWithOSIMByNameAsync(ByVal sessionId As String, ByVal osimTargetLabel As String, ByVal userState As Object)
         If (Me.RegisterComputerWithOSIMByNameOperationCompleted Is Nothing) Then
-            ' OnRegisterComputerWithOSIMByNameOperationCompleted stands in DSMWebServiceAPIService.73.vb.
+            ' OnRegisterComputerWithOSIMByNameOperationCompleted stands in DSMWebServiceAPIService.OSInstallation.vb.
             Me.RegisterComputerWithOSIMByNameOperationCompleted = AddressOf Me.OnRegisterComputerWithOSIMByNameOperationCompleted
         End If
         Me.InvokeAsync("RegisterComputerWithOSIMByName", New Object() {sessionId, osimTargetLabel}, Me.RegisterComputerWithOSIMByNameOperationCompleted, userState)
