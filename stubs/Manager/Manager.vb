@@ -1,6 +1,6 @@
 ' A stand-in for the management server's SOAP web service, not part of the program: it listens
 ' on 127.0.0.1, answers the SOAP 1.1 calls of DSMWebServiceAPIService, keeps the sessions and
-' the SSPI token exchange (STANDINS.md) and leaves everything else to the store.
+' the SSPI token exchange and leaves everything else to the store.
 
 Public Class Manager
     Implements IDisposable

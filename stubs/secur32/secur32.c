@@ -2,7 +2,7 @@
  * Stand-in for Windows' secur32.dll, so that Module1's SSPI round runs under Mono on Linux.
  * It is not part of the program. Mono loads it as libsecur32.so for Lib "secur32.dll".
  * Only the five functions Module1 declares, with the layouts it declares, and the token
- * exchange that the manager stand-in understands (see STANDINS.md, section 2):
+ * exchange that the manager stand-in understands:
  *   negotiate:    "NTLMSSP" 0x00, 01 00 00 00, user name
  *   challenge:    "NTLMSSP" 0x00, 02 00 00 00, 8 bytes (made by the manager stand-in)
  *   authenticate: "NTLMSSP" 0x00, 03 00 00 00, the challenge's 8 bytes, user name
