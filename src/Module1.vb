@@ -269,11 +269,10 @@ Module Module1
     Private Function InternalCreateAuthenticationData(ByVal strBase64Data As String) As AuthenticationData
         ' size is the character count of the base64 text, not the raw token length: a 40-byte
         ' token encodes to 56 characters (14 groups of 4). Len of Nothing is 0.
-        Dim TempAuthData As New AuthenticationData With { _
+        Return New AuthenticationData With { _
             .authenticationData = strBase64Data, _
             .size = Len(strBase64Data) _
         }
-        Return TempAuthData
     End Function
 
     Friend Const NTLMSP_NAME As String = "NTLM" ' Or Negotiate
