@@ -18,7 +18,7 @@ Public Class AssetScriptJobsTests
         Return jobs.OrderBy(Function(j) j.jobName).ToArray()
     End Function
 
-    ' J4: two jobs come back, with their uids, through the list and by uid, Set changes one, and they link to
+    ' Two jobs come back, with their uids, through the list and by uid, Set changes one, and they link to
     ' units and unit groups; a deleted one is gone.
     <Fact>
     Public Sub ScriptJobsAreListedReadChangedAndLinked()

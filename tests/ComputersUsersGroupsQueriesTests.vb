@@ -13,12 +13,12 @@ Public Class ComputersUsersGroupsQueriesTests
         Return client.CreateComputer(sessionId, New CreateComputerProperties() With {.computerHostName = hostName, .computerPrimaryNetworkAddress = "10.0.0.1"})
     End Function
 
-    ' J9: the query list of a unit opens, pages and closes; a closed handle is refused.
+    ' The query list of a unit opens, pages and closes; a closed handle is refused.
     <Fact>
     Public Sub UnitQueryListOpensPagesAndCloses()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
-        Dim computerId As String = NewComputer(client, sessionId, "j9-host")
+        Dim computerId As String = NewComputer(client, sessionId, "query-host")
         Dim handle As Long?, handleSet As Boolean, total As Long?, totalSet As Boolean
         client.OpenUnitQueryList(sessionId, computerId, New UnitQueryPropertiesRequired() With {.queryIdRequired = True, .queryNameRequired = True}, handle, handleSet, total, totalSet)
         Assert.True(handleSet)
@@ -29,30 +29,30 @@ Public Class ComputersUsersGroupsQueriesTests
         client.Logout(sessionId)
     End Sub
 
-    ' J10: FindUserProfile finds a profile made with CreateUserProfile; FindUserAccount finds no
+    ' FindUserProfile finds a profile made with CreateUserProfile; FindUserAccount finds no
     ' account under a name never made.
     <Fact>
     Public Sub FindUserProfileFindsCreatedProfile()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
-        client.CreateUserProfile(sessionId, New CreateUserProfileProperties() With {.userProfileName = "j10-profile"})
+        client.CreateUserProfile(sessionId, New CreateUserProfileProperties() With {.userProfileName = "user-profile"})
         Dim total As Long?, totalSet As Boolean
-        Dim profiles As UserProfileProperties() = client.FindUserProfile(sessionId, "j10-profile", 10, New UserProfilePropertiesRequired(), total, totalSet)
+        Dim profiles As UserProfileProperties() = client.FindUserProfile(sessionId, "user-profile", 10, New UserProfilePropertiesRequired(), total, totalSet)
         Assert.Single(profiles)
         Assert.Equal(1L, total.Value)
-        Dim accounts As UserAccountProperties() = client.FindUserAccount(sessionId, "j10-nobody", 10, New UserAccountPropertiesRequired(), total, totalSet)
+        Dim accounts As UserAccountProperties() = client.FindUserAccount(sessionId, "nobody", 10, New UserAccountPropertiesRequired(), total, totalSet)
         Assert.True(accounts Is Nothing OrElse accounts.Length = 0)
         client.Logout(sessionId)
     End Sub
 
-    ' J11: the unit member list of a unit group lists its two linked computers; a computer's
+    ' The unit member list of a unit group lists its two linked computers; a computer's
     ' group list, opened through Begin/End, holds the group.
     <Fact>
     Public Sub UnitGroupUnitMemberListPagesItsTotal()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
-        Dim groupId As String = client.CreateUnitGroup(sessionId, Nothing, New CreateUnitGroupProperties() With {.groupLabel = "j11-group"})
-        Dim computerIds As String() = {NewComputer(client, sessionId, "j11-a"), NewComputer(client, sessionId, "j11-b")}
+        Dim groupId As String = client.CreateUnitGroup(sessionId, Nothing, New CreateUnitGroupProperties() With {.groupLabel = "member-group"})
+        Dim computerIds As String() = {NewComputer(client, sessionId, "member-a"), NewComputer(client, sessionId, "member-b")}
         client.LinkComputersToUnitGroup(sessionId, groupId, computerIds)
         Dim handle As Long?, handleSet As Boolean, total As Long?, totalSet As Boolean
         client.OpenUnitGroupUnitMembersList(sessionId, groupId, Nothing, New UnitPropertiesRequired(), handle, handleSet, total, totalSet)
@@ -66,23 +66,23 @@ Public Class ComputersUsersGroupsQueriesTests
         client.Logout(sessionId)
     End Sub
 
-    ' J12: FindComputer finds a computer made with CreateComputer by its host name, and
+    ' FindComputer finds a computer made with CreateComputer by its host name, and
     ' SearchComputerProperty by COMPUTERHOSTNAME returns exactly its id.
     <Fact>
     Public Sub FindComputerFindsCreatedComputer()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
-        Dim computerId As String = NewComputer(client, sessionId, "j12-host")
+        Dim computerId As String = NewComputer(client, sessionId, "found-host")
         Dim total As Long?, totalSet As Boolean
-        Dim found As ComputerProperties() = client.FindComputer(sessionId, "j12-host", 10, New ComputerPropertiesRequired() With {.computerHostNameRequired = True}, total, totalSet)
-        Assert.Equal("j12-host", Assert.Single(found).computerHostName)
+        Dim found As ComputerProperties() = client.FindComputer(sessionId, "found-host", 10, New ComputerPropertiesRequired() With {.computerHostNameRequired = True}, total, totalSet)
+        Assert.Equal("found-host", Assert.Single(found).computerHostName)
         Assert.True(totalSet)
         Assert.Equal(1L, total.Value)
-        Assert.Equal(New String() {computerId}, client.SearchComputerProperty(sessionId, PROPERTYTYPE.COMPUTERHOSTNAME, "j12-host"))
+        Assert.Equal(New String() {computerId}, client.SearchComputerProperty(sessionId, PROPERTYTYPE.COMPUTERHOSTNAME, "found-host"))
         client.Logout(sessionId)
     End Sub
 
-    ' J11: a unit group made by name with one computer, linked by name to a second, is found by
+    ' A unit group made by name with one computer, linked by name to a second, is found by
     ' its name, and the member list of the id it comes back with holds both computers.
     <Fact>
     Public Sub UnitGroupByNameLinksComputersByName()

@@ -9,7 +9,7 @@ Public Class OSInstallationAndScalabilityTests
         Me.fixture = fixture
     End Sub
 
-    ' J5: a computer made with CreateOSIMComputer is kept by the stand-in, which answers its new
+    ' A computer made with CreateOSIMComputer is kept by the stand-in, which answers its new
     ' id, through the blocking call and through the Async call's Completed event; the by-name
     ' OS installation calls on it answer, and it is found again by its label with its MAC address.
     <Fact>
@@ -17,7 +17,7 @@ Public Class OSInstallationAndScalabilityTests
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
         Dim props As New CreateOSIMComputerProperties()
-        props.computerLabel = "osim-j5"
+        props.computerLabel = "osim-computer"
         props.computerPrimaryMACAddress = "00:11:22:33:44:55"
         props.computerPrimaryMACAddressSupplied = True
         Dim computerId As String = client.CreateOSIMComputer(sessionId, props)
@@ -34,14 +34,14 @@ Public Class OSInstallationAndScalabilityTests
         Assert.False(String.IsNullOrEmpty(computerId))
         Assert.NotEqual(computerId, completed.Result)
 
-        client.RegisterComputerWithOSIMByName(sessionId, "osim-j5")
-        client.AssignOSIMTargetsToBootServerByName(sessionId, "boot-server", New String() {"osim-j5"})
-        Dim targets As OSIMProperties() = client.GetOSIMTargetByName(sessionId, "osim-j5")
+        client.RegisterComputerWithOSIMByName(sessionId, "osim-computer")
+        client.AssignOSIMTargetsToBootServerByName(sessionId, "boot-server", New String() {"osim-computer"})
+        Dim targets As OSIMProperties() = client.GetOSIMTargetByName(sessionId, "osim-computer")
         Assert.Contains(targets, Function(p) p.propertyName = "computerPrimaryMACAddress" AndAlso p.propertyValue = "00:11:22:33:44:55")
         client.Logout(sessionId)
     End Sub
 
-    ' J6: the scalability server list opens, pages and closes; a closed handle is refused.
+    ' The scalability server list opens, pages and closes; a closed handle is refused.
     <Fact>
     Public Sub ScalabilityServerListOpensPagesAndCloses()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()

@@ -9,7 +9,7 @@ Public Class PoliciesAndJobContainersTests
         Me.fixture = fixture
     End Sub
 
-    ' J13: policies made with CreateSoftwarePolicy2 come back through the version 2 list and get.
+    ' Policies made with CreateSoftwarePolicy2 come back through the version 2 list and get.
     <Fact>
     Public Sub CreatedPoliciesComeBackThroughListAndGet()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
@@ -34,7 +34,7 @@ Public Class PoliciesAndJobContainersTests
         Assert.Equal("second", policy.comment)
     End Sub
 
-    ' J14: the unit job page arrives through GetSoftwareJobUnitSoftwareJobs2Completed; the parent
+    ' The unit job page arrives through GetSoftwareJobUnitSoftwareJobs2Completed; the parent
     ' container list triple is answered; a container's priority is set.
     <Fact>
     Public Sub UnitJobsArriveAsyncAndParentContainerCallsAnswer()

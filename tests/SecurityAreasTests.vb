@@ -11,14 +11,14 @@ Public Class SecurityAreasTests
         Me.fixture = fixture
     End Sub
 
-    ' J8: areas made with CreateSecurityArea come back through the list and by id and name,
+    ' Areas made with CreateSecurityArea come back through the list and by id and name,
     ' SetSecurityArea changes one, and DeleteSecurityAreasAsync removes one.
     <Fact>
     Public Async Function SecurityAreasListGetSetAndDeleteAsync() As Task
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
         Dim sessionId As String = fixture.Login(client)
-        Dim firstId As String = client.CreateSecurityArea(sessionId, New CreateSecurityAreaProperties With {.securityAreaName = "J8 first", .securityAreaDescription = "one"})
-        Dim secondId As String = client.CreateSecurityArea(sessionId, New CreateSecurityAreaProperties With {.securityAreaName = "J8 second", .securityAreaDescription = "two"})
+        Dim firstId As String = client.CreateSecurityArea(sessionId, New CreateSecurityAreaProperties With {.securityAreaName = "first area", .securityAreaDescription = "one"})
+        Dim secondId As String = client.CreateSecurityArea(sessionId, New CreateSecurityAreaProperties With {.securityAreaName = "second area", .securityAreaDescription = "two"})
         Dim required As New SecurityAreaPropertiesRequired With {.securityAreaNameRequired = True, .securityAreaDescriptionRequired = True}
 
         Dim handle As Long?, handleSpecified As Boolean, total As Long?, totalSpecified As Boolean
@@ -26,10 +26,10 @@ Public Class SecurityAreasTests
         Dim listed As SecurityAreaProperties() = client.GetSecurityAreas(sessionId, handle.Value, 10)
         client.CloseSecurityAreaList(sessionId, handle.Value)
         Assert.Equal(2L, total)
-        Assert.Equal({"J8 first", "J8 second"}, listed.Select(Function(a) a.securityAreaName).OrderBy(Function(n) n))
+        Assert.Equal({"first area", "second area"}, listed.Select(Function(a) a.securityAreaName).OrderBy(Function(n) n))
 
         Assert.Equal("one", client.GetSecurityArea(sessionId, firstId, required).securityAreaDescription)
-        Assert.Equal("two", client.GetSecurityAreaByName(sessionId, "J8 second", required).securityAreaDescription)
+        Assert.Equal("two", client.GetSecurityAreaByName(sessionId, "second area", required).securityAreaDescription)
         client.SetSecurityArea(sessionId, firstId, New SetSecurityAreaProperties With {.securityAreaDescription = "changed", .securityAreaDescriptionSupplied = True})
         Assert.Equal("changed", client.GetSecurityArea(sessionId, firstId, required).securityAreaDescription)
 

@@ -19,7 +19,7 @@ Public Class SessionsAndPackagesTests
         Return New AuthenticationData With {.authenticationData = text, .size = text.Length}
     End Function
 
-    ' J2: a WSChallenge round, answered with WSAuthenticate, opens a session.
+    ' A WSChallenge round, answered with WSAuthenticate, opens a session.
     <Fact>
     Public Sub WSChallengeRoundOpensSession()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
@@ -37,7 +37,7 @@ Public Class SessionsAndPackagesTests
         client.Logout(sessionId)
     End Sub
 
-    ' J17: created packages come back through the package list; SetSoftwarePackage changes one.
+    ' Created packages come back through the package list; SetSoftwarePackage changes one.
     <Fact>
     Public Sub PackagesListAndSet()
         Dim client As DSMWebServiceAPIService = fixture.NewClient()
