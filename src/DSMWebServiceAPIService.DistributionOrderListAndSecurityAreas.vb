@@ -239,20 +239,20 @@ Partial Public Class DSMWebServiceAPIService
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("", RequestNamespace:="urn://www.ca.com/Unicenter/DSM/r11", ResponseNamespace:="urn://www.ca.com/Unicenter/DSM/r11", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)> _
-    Public Function GetManagerDateTime(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String) As <System.Xml.Serialization.XmlElementAttribute("managerDateTime")> Date
+    Public Function GetManagerDateTime(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal sessionId As String) As <System.Xml.Serialization.XmlElementAttribute("managerDateTime", IsNullable:=true)> System.Nullable(Of Date)
         ' The single result slot holds the value of the managerDateTime element, unboxed here
-        ' as Date.
+        ' as a nullable Date; a nil element gives Nothing.
         Dim results() As Object = Me.Invoke("GetManagerDateTime", New Object() {sessionId})
-        Return DirectCast(results(0),Date)
+        Return DirectCast(results(0),System.Nullable(Of Date))
     End Function
     
     Public Function BeginGetManagerDateTime(ByVal sessionId As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Return Me.BeginInvoke("GetManagerDateTime", New Object() {sessionId}, callback, asyncState)
     End Function
     
-    Public Function EndGetManagerDateTime(ByVal asyncResult As System.IAsyncResult) As Date
+    Public Function EndGetManagerDateTime(ByVal asyncResult As System.IAsyncResult) As System.Nullable(Of Date)
         Dim results() As Object = Me.EndInvoke(asyncResult)
-        Return DirectCast(results(0),Date)
+        Return DirectCast(results(0),System.Nullable(Of Date))
     End Function
     
     Public Overloads Sub GetManagerDateTimeAsync(ByVal sessionId As String)

@@ -247,14 +247,13 @@ Partial Public Class GetManagerDateTimeCompletedEventArgs
     ''' <summary>
     ''' This reads slot 0 only, after the error check.
     ''' </summary>
-    Public ReadOnly Property Result() As Date
+    Public ReadOnly Property Result() As System.Nullable(Of Date)
         Get
             Me.RaiseExceptionIfNecessary
-            ' A Nothing slot converts to the default Date (midnight, 1 January of year 1)
-            ' instead of throwing, and that value cannot be told apart from a real one here.
+            ' A nil managerDateTime leaves a Nothing slot, and the result is Nothing.
             ' No conversion between local and UTC time happens in this getter; the value keeps
             ' whatever Kind it held.
-            Return CType(Me.results(0),Date)
+            Return CType(Me.results(0),System.Nullable(Of Date))
         End Get
     End Property
 End Class
